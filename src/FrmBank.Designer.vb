@@ -1,0 +1,626 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmBank
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmBank))
+        Me.TblBancBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.CmdAdd = New System.Windows.Forms.ToolStripButton()
+        Me.CmdEdit = New System.Windows.Forms.ToolStripButton()
+        Me.CmdDelete = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdDefaultBank = New System.Windows.Forms.ToolStripButton()
+        Me.CmdRefresh = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdExit = New System.Windows.Forms.ToolStripButton()
+        Me.TblBancDataGridView = New System.Windows.Forms.DataGridView()
+        Me.GBoxRecherche = New System.Windows.Forms.GroupBox()
+        Me.EndWithRadioButton = New System.Windows.Forms.RadioButton()
+        Me.ContainsExactRadioButton = New System.Windows.Forms.RadioButton()
+        Me.ContainsRadioButton = New System.Windows.Forms.RadioButton()
+        Me.StartWithRadioButton = New System.Windows.Forms.RadioButton()
+        Me.TxtSearch = New System.Windows.Forms.ComboBox()
+        Me.LblSearchList = New System.Windows.Forms.Label()
+        Me.LblSearchBy = New System.Windows.Forms.Label()
+        Me.CmbSearchBy = New System.Windows.Forms.ComboBox()
+        Me.PnlHead = New System.Windows.Forms.Panel()
+        Me.EtiPendu = New System.Windows.Forms.PictureBox()
+        Me.PicBank = New System.Windows.Forms.PictureBox()
+        Me.TimerAffichage = New System.Windows.Forms.Timer(Me.components)
+        Me.TblBancBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PrintCheckDataSet = New PrintCheck.PrintCheckDataSet()
+        Me.TblBancTableAdapter = New PrintCheck.PrintCheckDataSetTableAdapters.TblBancTableAdapter()
+        Me.TableAdapterManager = New PrintCheck.PrintCheckDataSetTableAdapters.TableAdapterManager()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.mntxy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.sharpxy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ltrxy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ordxy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.datexy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.sharpnbr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me.TblBancBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TblBancBindingNavigator.SuspendLayout()
+        CType(Me.TblBancDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GBoxRecherche.SuspendLayout()
+        Me.PnlHead.SuspendLayout()
+        CType(Me.EtiPendu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicBank, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TblBancBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PrintCheckDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TblBancBindingNavigator
+        '
+        Me.TblBancBindingNavigator.AddNewItem = Nothing
+        Me.TblBancBindingNavigator.BindingSource = Me.TblBancBindingSource
+        Me.TblBancBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblBancBindingNavigator.DeleteItem = Nothing
+        Me.TblBancBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.TblBancBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultBank, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})
+        Me.TblBancBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.TblBancBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.TblBancBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.TblBancBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.TblBancBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.TblBancBindingNavigator.Name = "TblBancBindingNavigator"
+        Me.TblBancBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.TblBancBindingNavigator.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.TblBancBindingNavigator.Size = New System.Drawing.Size(701, 39)
+        Me.TblBancBindingNavigator.TabIndex = 0
+        Me.TblBancBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(37, 36)
+        Me.BindingNavigatorCountItem.Text = "de {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Nombre total d'éléments"
+        '
+        'CmdAdd
+        '
+        Me.CmdAdd.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CmdAdd.Image = My.Resources.Resources.add32
+        Me.CmdAdd.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CmdAdd.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CmdAdd.Name = "CmdAdd"
+        Me.CmdAdd.Size = New System.Drawing.Size(36, 36)
+        Me.CmdAdd.Text = "Ajouter nouveau"
+        '
+        'CmdEdit
+        '
+        Me.CmdEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CmdEdit.Image = My.Resources.Resources.edit32
+        Me.CmdEdit.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CmdEdit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CmdEdit.Name = "CmdEdit"
+        Me.CmdEdit.Size = New System.Drawing.Size(36, 36)
+        Me.CmdEdit.Text = "Modifier"
+        '
+        'CmdDelete
+        '
+        Me.CmdDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CmdDelete.Image = My.Resources.Resources.remove32
+        Me.CmdDelete.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CmdDelete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CmdDelete.Name = "CmdDelete"
+        Me.CmdDelete.Size = New System.Drawing.Size(36, 36)
+        Me.CmdDelete.Text = "Supprimer"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 39)
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = My.Resources.Resources.first32
+        Me.BindingNavigatorMoveFirstItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMoveFirstItem.Text = "Placer en premier"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = My.Resources.Resources.preview32
+        Me.BindingNavigatorMovePreviousItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMovePreviousItem.Text = "Déplacer vers le haut"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 39)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Position actuelle"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 39)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = My.Resources.Resources.next32
+        Me.BindingNavigatorMoveNextItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMoveNextItem.Text = "Déplacer vers le bas"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = My.Resources.Resources.last32
+        Me.BindingNavigatorMoveLastItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMoveLastItem.Text = "Placer en dernier"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 39)
+        '
+        'CmdDefaultBank
+        '
+        Me.CmdDefaultBank.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CmdDefaultBank.ForeColor = System.Drawing.Color.Red
+        Me.CmdDefaultBank.Image = My.Resources.Resources.defaultbank32
+        Me.CmdDefaultBank.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CmdDefaultBank.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CmdDefaultBank.Name = "CmdDefaultBank"
+        Me.CmdDefaultBank.Size = New System.Drawing.Size(36, 36)
+        Me.CmdDefaultBank.Text = My.MySettings.Default.default_bank
+        Me.CmdDefaultBank.ToolTipText = "Banque par défaut"
+        '
+        'CmdRefresh
+        '
+        Me.CmdRefresh.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CmdRefresh.Image = My.Resources.Resources.refresh32
+        Me.CmdRefresh.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CmdRefresh.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CmdRefresh.Name = "CmdRefresh"
+        Me.CmdRefresh.Size = New System.Drawing.Size(36, 36)
+        Me.CmdRefresh.Text = "Actualiser"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 39)
+        '
+        'CmdExit
+        '
+        Me.CmdExit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CmdExit.Image = My.Resources.Resources.exit32
+        Me.CmdExit.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.CmdExit.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CmdExit.Name = "CmdExit"
+        Me.CmdExit.Size = New System.Drawing.Size(36, 36)
+        Me.CmdExit.Text = "Quitter"
+        '
+        'TblBancDataGridView
+        '
+        Me.TblBancDataGridView.AllowUserToAddRows = False
+        Me.TblBancDataGridView.AllowUserToDeleteRows = False
+        Me.TblBancDataGridView.AutoGenerateColumns = False
+        Me.TblBancDataGridView.BackgroundColor = System.Drawing.Color.White
+        Me.TblBancDataGridView.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.TblBancDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.TblBancDataGridView.ColumnHeadersHeight = 25
+        Me.TblBancDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.mntxy, Me.sharpxy, Me.ltrxy, Me.ordxy, Me.datexy, Me.sharpnbr})
+        Me.TblBancDataGridView.DataSource = Me.TblBancBindingSource
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.TblBancDataGridView.DefaultCellStyle = DataGridViewCellStyle2
+        Me.TblBancDataGridView.Location = New System.Drawing.Point(6, 160)
+        Me.TblBancDataGridView.MultiSelect = False
+        Me.TblBancDataGridView.Name = "TblBancDataGridView"
+        Me.TblBancDataGridView.ReadOnly = True
+        Me.TblBancDataGridView.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
+        Me.TblBancDataGridView.RowHeadersWidth = 25
+        Me.TblBancDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.TblBancDataGridView.Size = New System.Drawing.Size(689, 225)
+        Me.TblBancDataGridView.TabIndex = 1
+        '
+        'GBoxRecherche
+        '
+        Me.GBoxRecherche.Controls.Add(Me.EndWithRadioButton)
+        Me.GBoxRecherche.Controls.Add(Me.ContainsExactRadioButton)
+        Me.GBoxRecherche.Controls.Add(Me.ContainsRadioButton)
+        Me.GBoxRecherche.Controls.Add(Me.StartWithRadioButton)
+        Me.GBoxRecherche.Controls.Add(Me.TxtSearch)
+        Me.GBoxRecherche.Controls.Add(Me.LblSearchList)
+        Me.GBoxRecherche.Controls.Add(Me.LblSearchBy)
+        Me.GBoxRecherche.Controls.Add(Me.CmbSearchBy)
+        Me.GBoxRecherche.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GBoxRecherche.Location = New System.Drawing.Point(485, 40)
+        Me.GBoxRecherche.Name = "GBoxRecherche"
+        Me.GBoxRecherche.Size = New System.Drawing.Size(210, 115)
+        Me.GBoxRecherche.TabIndex = 672
+        Me.GBoxRecherche.TabStop = False
+        Me.GBoxRecherche.Text = "Recherche"
+        '
+        'EndWithRadioButton
+        '
+        Me.EndWithRadioButton.Appearance = System.Windows.Forms.Appearance.Button
+        Me.EndWithRadioButton.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.EndWithRadioButton.FlatAppearance.BorderSize = 0
+        Me.EndWithRadioButton.ForeColor = System.Drawing.Color.White
+        Me.EndWithRadioButton.Location = New System.Drawing.Point(182, 60)
+        Me.EndWithRadioButton.Name = "EndWithRadioButton"
+        Me.EndWithRadioButton.Size = New System.Drawing.Size(23, 23)
+        Me.EndWithRadioButton.TabIndex = 703
+        Me.EndWithRadioButton.Text = ">"
+        Me.EndWithRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.EndWithRadioButton.UseVisualStyleBackColor = False
+        '
+        'ContainsExactRadioButton
+        '
+        Me.ContainsExactRadioButton.Appearance = System.Windows.Forms.Appearance.Button
+        Me.ContainsExactRadioButton.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.ContainsExactRadioButton.FlatAppearance.BorderSize = 0
+        Me.ContainsExactRadioButton.ForeColor = System.Drawing.Color.White
+        Me.ContainsExactRadioButton.Location = New System.Drawing.Point(158, 60)
+        Me.ContainsExactRadioButton.Name = "ContainsExactRadioButton"
+        Me.ContainsExactRadioButton.Size = New System.Drawing.Size(23, 23)
+        Me.ContainsExactRadioButton.TabIndex = 702
+        Me.ContainsExactRadioButton.Text = "="
+        Me.ContainsExactRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ContainsExactRadioButton.UseVisualStyleBackColor = False
+        '
+        'ContainsRadioButton
+        '
+        Me.ContainsRadioButton.Appearance = System.Windows.Forms.Appearance.Button
+        Me.ContainsRadioButton.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.ContainsRadioButton.Checked = True
+        Me.ContainsRadioButton.FlatAppearance.BorderSize = 0
+        Me.ContainsRadioButton.ForeColor = System.Drawing.Color.White
+        Me.ContainsRadioButton.Location = New System.Drawing.Point(134, 60)
+        Me.ContainsRadioButton.Name = "ContainsRadioButton"
+        Me.ContainsRadioButton.Size = New System.Drawing.Size(23, 23)
+        Me.ContainsRadioButton.TabIndex = 701
+        Me.ContainsRadioButton.TabStop = True
+        Me.ContainsRadioButton.Text = "[]"
+        Me.ContainsRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ContainsRadioButton.UseVisualStyleBackColor = False
+        '
+        'StartWithRadioButton
+        '
+        Me.StartWithRadioButton.Appearance = System.Windows.Forms.Appearance.Button
+        Me.StartWithRadioButton.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.StartWithRadioButton.FlatAppearance.BorderSize = 0
+        Me.StartWithRadioButton.ForeColor = System.Drawing.Color.White
+        Me.StartWithRadioButton.Location = New System.Drawing.Point(110, 60)
+        Me.StartWithRadioButton.Name = "StartWithRadioButton"
+        Me.StartWithRadioButton.Size = New System.Drawing.Size(23, 23)
+        Me.StartWithRadioButton.TabIndex = 700
+        Me.StartWithRadioButton.Text = "<"
+        Me.StartWithRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.StartWithRadioButton.UseVisualStyleBackColor = False
+        '
+        'TxtSearch
+        '
+        Me.TxtSearch.BackColor = System.Drawing.Color.White
+        Me.TxtSearch.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
+        Me.TxtSearch.Font = New System.Drawing.Font("Calibri", 9.0!)
+        Me.TxtSearch.ForeColor = System.Drawing.Color.Black
+        Me.TxtSearch.FormattingEnabled = True
+        Me.TxtSearch.Location = New System.Drawing.Point(5, 86)
+        Me.TxtSearch.Name = "TxtSearch"
+        Me.TxtSearch.Size = New System.Drawing.Size(200, 22)
+        Me.TxtSearch.TabIndex = 696
+        '
+        'LblSearchList
+        '
+        Me.LblSearchList.AutoSize = True
+        Me.LblSearchList.Font = New System.Drawing.Font("Calibri", 9.0!)
+        Me.LblSearchList.ForeColor = System.Drawing.Color.Black
+        Me.LblSearchList.Location = New System.Drawing.Point(6, 67)
+        Me.LblSearchList.Name = "LblSearchList"
+        Me.LblSearchList.Size = New System.Drawing.Size(63, 14)
+        Me.LblSearchList.TabIndex = 74
+        Me.LblSearchList.Text = "&Recherche"
+        '
+        'LblSearchBy
+        '
+        Me.LblSearchBy.AutoSize = True
+        Me.LblSearchBy.Font = New System.Drawing.Font("Calibri", 9.0!)
+        Me.LblSearchBy.ForeColor = System.Drawing.Color.Black
+        Me.LblSearchBy.Location = New System.Drawing.Point(6, 17)
+        Me.LblSearchBy.Name = "LblSearchBy"
+        Me.LblSearchBy.Size = New System.Drawing.Size(84, 14)
+        Me.LblSearchBy.TabIndex = 72
+        Me.LblSearchBy.Text = "&Recherche par"
+        '
+        'CmbSearchBy
+        '
+        Me.CmbSearchBy.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbSearchBy.Font = New System.Drawing.Font("Calibri", 9.0!)
+        Me.CmbSearchBy.FormattingEnabled = True
+        Me.CmbSearchBy.Items.AddRange(New Object() {"Code Banque", "Libellé"})
+        Me.CmbSearchBy.Location = New System.Drawing.Point(5, 36)
+        Me.CmbSearchBy.Name = "CmbSearchBy"
+        Me.CmbSearchBy.Size = New System.Drawing.Size(200, 22)
+        Me.CmbSearchBy.TabIndex = 15
+        '
+        'PnlHead
+        '
+        Me.PnlHead.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.PnlHead.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PnlHead.Controls.Add(Me.EtiPendu)
+        Me.PnlHead.Controls.Add(Me.PicBank)
+        Me.PnlHead.Location = New System.Drawing.Point(6, 48)
+        Me.PnlHead.Name = "PnlHead"
+        Me.PnlHead.Size = New System.Drawing.Size(477, 107)
+        Me.PnlHead.TabIndex = 671
+        '
+        'EtiPendu
+        '
+        Me.EtiPendu.BackColor = System.Drawing.Color.Transparent
+        Me.EtiPendu.Cursor = System.Windows.Forms.Cursors.Default
+        Me.EtiPendu.Location = New System.Drawing.Point(80, 18)
+        Me.EtiPendu.Name = "EtiPendu"
+        Me.EtiPendu.Size = New System.Drawing.Size(247, 70)
+        Me.EtiPendu.TabIndex = 650
+        Me.EtiPendu.TabStop = False
+        '
+        'PicBank
+        '
+        Me.PicBank.BackColor = System.Drawing.Color.Transparent
+        Me.PicBank.Image = My.Resources.Resources.bank96
+        Me.PicBank.Location = New System.Drawing.Point(373, 3)
+        Me.PicBank.Name = "PicBank"
+        Me.PicBank.Size = New System.Drawing.Size(96, 96)
+        Me.PicBank.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PicBank.TabIndex = 649
+        Me.PicBank.TabStop = False
+        '
+        'TimerAffichage
+        '
+        Me.TimerAffichage.Enabled = True
+        Me.TimerAffichage.Interval = 35
+        '
+        'TblBancBindingSource
+        '
+        Me.TblBancBindingSource.DataMember = "TblBanc"
+        Me.TblBancBindingSource.DataSource = Me.PrintCheckDataSet
+        '
+        'PrintCheckDataSet
+        '
+        Me.PrintCheckDataSet.DataSetName = "PrintCheckDataSet"
+        Me.PrintCheckDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TblBancTableAdapter
+        '
+        Me.TblBancTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.TblBancTableAdapter = Me.TblBancTableAdapter
+        Me.TableAdapterManager.TblCheckTableAdapter = Nothing
+        Me.TableAdapterManager.TblLogoTableAdapter = Nothing
+        Me.TableAdapterManager.TblSocieteTableAdapter = Nothing
+        Me.TableAdapterManager.TblUserTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = PrintCheck.PrintCheckDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "idbanc"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Code"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        Me.DataGridViewTextBoxColumn1.ToolTipText = "Code"
+        Me.DataGridViewTextBoxColumn1.Width = 53
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "libbanc"
+        DataGridViewCellStyle3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DataGridViewTextBoxColumn2.DefaultCellStyle = DataGridViewCellStyle3
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Libellé"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        Me.DataGridViewTextBoxColumn2.ToolTipText = "Libellé"
+        Me.DataGridViewTextBoxColumn2.Width = 140
+        '
+        'mntxy
+        '
+        Me.mntxy.DataPropertyName = "mntxy"
+        Me.mntxy.HeaderText = "Montant XY"
+        Me.mntxy.Name = "mntxy"
+        Me.mntxy.ReadOnly = True
+        Me.mntxy.ToolTipText = "Montant XY"
+        Me.mntxy.Width = 75
+        '
+        'sharpxy
+        '
+        Me.sharpxy.DataPropertyName = "ltr1xy"
+        DataGridViewCellStyle4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.sharpxy.DefaultCellStyle = DataGridViewCellStyle4
+        Me.sharpxy.HeaderText = "Lettre 1 XY"
+        Me.sharpxy.Name = "sharpxy"
+        Me.sharpxy.ReadOnly = True
+        Me.sharpxy.ToolTipText = "Lettre 1 XY"
+        Me.sharpxy.Width = 75
+        '
+        'ltrxy
+        '
+        Me.ltrxy.DataPropertyName = "ltr2xy"
+        Me.ltrxy.HeaderText = "Lettre 2 XY"
+        Me.ltrxy.Name = "ltrxy"
+        Me.ltrxy.ReadOnly = True
+        Me.ltrxy.ToolTipText = "Lettre 2 XY"
+        Me.ltrxy.Width = 75
+        '
+        'ordxy
+        '
+        Me.ordxy.DataPropertyName = "ordxy"
+        DataGridViewCellStyle5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.ordxy.DefaultCellStyle = DataGridViewCellStyle5
+        Me.ordxy.HeaderText = "Ordre XY"
+        Me.ordxy.Name = "ordxy"
+        Me.ordxy.ReadOnly = True
+        Me.ordxy.ToolTipText = "Ordre XY"
+        Me.ordxy.Width = 75
+        '
+        'datexy
+        '
+        Me.datexy.DataPropertyName = "datexy"
+        Me.datexy.HeaderText = "Date XY"
+        Me.datexy.Name = "datexy"
+        Me.datexy.ReadOnly = True
+        Me.datexy.ToolTipText = "Date XY"
+        Me.datexy.Width = 75
+        '
+        'sharpnbr
+        '
+        Me.sharpnbr.DataPropertyName = "ltr1nbr"
+        Me.sharpnbr.HeaderText = "Nombre"
+        Me.sharpnbr.Name = "sharpnbr"
+        Me.sharpnbr.ReadOnly = True
+        Me.sharpnbr.ToolTipText = "Nombre"
+        Me.sharpnbr.Width = 75
+        '
+        'FrmBank
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(701, 390)
+        Me.Controls.Add(Me.GBoxRecherche)
+        Me.Controls.Add(Me.PnlHead)
+        Me.Controls.Add(Me.TblBancDataGridView)
+        Me.Controls.Add(Me.TblBancBindingNavigator)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "FrmBank"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Banques"
+        CType(Me.TblBancBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblBancBindingNavigator.ResumeLayout(False)
+        Me.TblBancBindingNavigator.PerformLayout()
+        CType(Me.TblBancDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GBoxRecherche.ResumeLayout(False)
+        Me.GBoxRecherche.PerformLayout()
+        Me.PnlHead.ResumeLayout(False)
+        Me.PnlHead.PerformLayout()
+        CType(Me.EtiPendu, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicBank, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TblBancBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PrintCheckDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents PrintCheckDataSet As PrintCheck.PrintCheckDataSet
+    Friend WithEvents TblBancBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblBancTableAdapter As PrintCheck.PrintCheckDataSetTableAdapters.TblBancTableAdapter
+    Friend WithEvents TableAdapterManager As PrintCheck.PrintCheckDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents TblBancBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TblBancDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CmdAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GBoxRecherche As System.Windows.Forms.GroupBox
+    Friend WithEvents EndWithRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents ContainsExactRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents ContainsRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents StartWithRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents TxtSearch As System.Windows.Forms.ComboBox
+    Friend WithEvents LblSearchList As System.Windows.Forms.Label
+    Friend WithEvents LblSearchBy As System.Windows.Forms.Label
+    Friend WithEvents CmbSearchBy As System.Windows.Forms.ComboBox
+    Friend WithEvents PnlHead As System.Windows.Forms.Panel
+    Friend WithEvents EtiPendu As System.Windows.Forms.PictureBox
+    Friend WithEvents PicBank As System.Windows.Forms.PictureBox
+    Friend WithEvents TimerAffichage As System.Windows.Forms.Timer
+    Friend WithEvents CmdDefaultBank As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mntxy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sharpxy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ltrxy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ordxy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents datexy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sharpnbr As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class

@@ -1,0 +1,100 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Protected Overrides Function OnInitialize(ByVal commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
+            Try
+                If System.IO.File.Exists(System.AppDomain.CurrentDomain.BaseDirectory & "PrintCheck.mdb") Then
+                Else
+                    ' The bundled database is written only when none sits beside the executable
+                    ' and no database path is saved.
+                    If My.Settings.str_db_path = Nothing Then
+                        My.Computer.FileSystem.WriteAllBytes(System.AppDomain.CurrentDomain.BaseDirectory & "PrintCheck.mdb", My.Resources.PrintCheck, False)
+                    End If
+                End If
+            Catch ex As Exception
+
+            End Try
+
+            Try
+                If System.IO.File.Exists(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log") Then
+                    Dim path_exist As String() = Nothing
+
+                    Using sr As New System.IO.StreamReader(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+                        Dim line As String = sr.ReadToEnd()
+                        ' Values are split on "|", so no stored value can contain that character.
+                        path_exist = line.Split(New Char() {"|"c})
+                        sr.Close()
+                    End Using
+                    ' Fields are read by fixed position, 0 to 20, and each is saved at once, so a
+                    ' file with fewer fields keeps the values already read and skips the rest.
+                    My.Settings.printer_default = path_exist(0).ToString
+                    My.Settings.Save()
+                    My.Settings.str_db_path = path_exist(1).ToString
+                    My.Settings.Save()
+                    My.Settings.order_check = path_exist(2).ToString
+                    My.Settings.Save()
+                    My.Settings.order_activ = path_exist(3).ToString
+                    My.Settings.Save()
+                    My.Settings.check_message = path_exist(4).ToString
+                    My.Settings.Save()
+                    My.Settings.logo_sizemode = path_exist(5).ToString
+                    My.Settings.Save()
+                    My.Settings.product_key = path_exist(6).ToString
+                    My.Settings.Save()
+                    My.Settings.edit_db_location = path_exist(7).ToString
+                    My.Settings.Save()
+                    ' A non-numeric value here, or at fields 12 and 18, throws and skips every
+                    ' later field.
+                    My.Settings.splashscreen_timeout = CInt(path_exist(8).ToString)
+                    My.Settings.Save()
+                    My.Settings.mnt_ltr = path_exist(9).ToString
+                    My.Settings.Save()
+                    My.Settings.default_bank = path_exist(10).ToString
+                    My.Settings.Save()
+                    My.Settings.banks_list = path_exist(11).ToString
+                    My.Settings.Save()
+                    My.Settings.str_security = CInt(path_exist(12).ToString)
+                    My.Settings.Save()
+                    My.Settings.str_init_sec = path_exist(13).ToString
+                    My.Settings.Save()
+                    My.Settings.default_company = path_exist(14).ToString
+                    My.Settings.Save()
+                    My.Settings.auto_update = path_exist(15).ToString
+                    My.Settings.Save()
+                    My.Settings.str_startup_path = path_exist(16).ToString
+                    My.Settings.Save()
+                    My.Settings.str_place = path_exist(17).ToString
+                    My.Settings.Save()
+                    My.Settings.bl_activ_date = CBool(path_exist(18).ToString)
+                    My.Settings.Save()
+                    My.Settings.str_link_check = path_exist(19).ToString
+                    My.Settings.Save()
+                    My.Settings.str_link_update = path_exist(20).ToString
+                    My.Settings.Save()
+                End If
+            Catch ex As Exception
+
+            End Try
+
+            ' This runs after the restore, so a restored path with neither ":" nor "\" is replaced
+            ' by the default.
+            If My.Settings.str_startup_path.ToString.Contains(":") Or My.Settings.str_startup_path.ToString.Contains("\") Then
+
+            Else
+                My.Settings.str_startup_path = "C:\PRINTCHECK"
+                My.Settings.Save()
+            End If
+
+            ' Seconds become milliseconds, so 3 gives a 3000 ms minimum splash display. It is set
+            ' before the base call, which shows the splash screen.
+            MinimumSplashScreenDisplayTime = My.Settings.splashscreen_timeout * 1000
+
+
+            Return MyBase.OnInitialize(commandLineArgs)
+        End Function
+
+    End Class
+
+
+End Namespace
