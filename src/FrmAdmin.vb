@@ -48,10 +48,13 @@ Public Class FrmAdmin
     End Sub
     'LinkProductKey cliqued
     Private Sub LinkProductKey_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkProductKey.LinkClicked
+        ' InputBox returns an empty string on Cancel, which ends the check further down
+        ' without a message.
+        Call Check_Product_Key(InputBox("SVP insérer la clé de produit", ))
+    End Sub
+    'Product key checked, also for FrmActivation
+    Friend Sub Check_Product_Key(ByVal strProductKey As String)
         Try
-            ' InputBox returns an empty string on Cancel, which ends the handler further down
-            ' without a message.
-            Dim strProductKey As String = InputBox("SVP insérer la clé de produit", )
             Dim strProductKeyIsValid As String = Nothing
 
             ' Both accepted keys set the same flag. Trial versus full is decided afterwards by

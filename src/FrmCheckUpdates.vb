@@ -48,7 +48,7 @@ Public Class FrmCheckUpdates
             Dim fs As StreamReader
             If File.Exists(My.Settings.str_startup_path & "\Check_Updates_PrintCheck.LOG") Then
                 TextUpdates.Text = vbNullString
-                fs = New StreamReader(My.Settings.str_startup_path & "\Check_Updates_PrintCheck.LOG", Encoding.Default)
+                fs = New StreamReader(My.Settings.str_startup_path & "\Check_Updates_PrintCheck.LOG", System.Text.Encoding.Default)
 
                 While Not fs.EndOfStream
                     TextUpdates.Text = TextUpdates.Text & fs.ReadLine & vbNewLine

@@ -4,6 +4,7 @@ Public Class FrmDownloader
     Private WithEvents downloader As New FileDownloader(False)
 
     Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
+        If My.Settings.str_link_update <> Nothing Then Me.txtFilesToDownload.Text = My.Settings.str_link_update
         If My.Settings.auto_update = Nothing Then
             If Not System.IO.Directory.Exists(My.Settings.str_startup_path) Then
                 System.IO.Directory.CreateDirectory(My.Settings.str_startup_path)
@@ -108,7 +109,7 @@ Public Class FrmDownloader
             p.WaitForExit()
 
             Create_Install_File()
-            Process.Start(My.Settings.str_startup_path & "\UPDATE-PRINTCHECK\Install.bat")
+            Process.Start("cmd.exe", "/c """ & My.Settings.str_startup_path & "\UPDATE-PRINTCHECK\Install.bat""")
             End
         End If
     End Sub
