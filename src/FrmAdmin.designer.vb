@@ -99,7 +99,7 @@ Partial Class FrmAdmin
         Me.LblVersion.ForeColor = System.Drawing.Color.Red
         Me.LblVersion.Location = New System.Drawing.Point(13, 37)
         Me.LblVersion.Name = "LblVersion"
-        Me.LblVersion.Size = New System.Drawing.Size(200, 13)
+        Me.LblVersion.Size = New System.Drawing.Size(200, 17)
         Me.LblVersion.TabIndex = 12
         Me.LblVersion.Text = "Version"
         '

@@ -114,12 +114,17 @@ Public Class FrmAdmin
         Try
             If MsgBox("Etes-vous sûr que vous voulez modifier l'emplacement de la base de données ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Base de données") = MsgBoxResult.Yes Then
                 ' This flag must be saved before End, because End stops the process at once and
-                ' unsaved settings would be lost.
+                ' unsaved settings would be lost. It also goes into SauveParam.log, which the next
+                ' start restores.
                 My.Settings.edit_db_location = "edit_db_location"
                 My.Settings.Save()
+                Call ClassCon.Sauve_Param_Global()
+                Dim myFile As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+                myFile.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+                myFile.Close()
                 MsgBox("Pour changer l'emplacement de la base données il faut redémarrer l'application", MsgBoxStyle.Information, "Base de données")
                 ' Starts a new instance before this one ends, so the restart needs no user action.
-                Process.Start(Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                Process.Start(Application.StartupPath & Path.DirectorySeparatorChar & My.Application.Info.AssemblyName & ".exe")
                 End
             Else
                 Exit Sub

@@ -1,6 +1,11 @@
 Public Class FrmChangePass
 
     Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
+        ' A "Utilisateur" may change only his own password (column 1 of FrmUsers is the user name).
+        If FrmPrintCheck.LblRole.Text = "Utilisateur" And FrmPrintCheck.LblUsername.Text <> FrmUsers.TblUserDataGridView.SelectedCells(1).Value Then
+            MsgBox("Seuls les administrateurs peuvent effectuer des modifications", MsgBoxStyle.Critical, "Attention")
+            Exit Sub
+        End If
         If TxtNewPass.Text = Nothing Then
             ErrorProvider1.SetError(TxtNewPass, "Ajouter le mot de passe")
             TxtNewPass.Focus()
@@ -18,15 +23,10 @@ Public Class FrmChangePass
     End Sub
 
     ''' <summary>
-    ''' Writes the new password of the user selected in FrmUsers (column 0 is IDUser, column 1
-    ''' the user name). A "Utilisateur" may change only his own password.
+    ''' Writes the new password of the user selected in FrmUsers (column 0 is IDUser).
     ''' </summary>
     Public Sub Action_Save()
         Try
-            If FrmPrintCheck.LblRole.Text = "Utilisateur" And FrmPrintCheck.LblUsername.Text <> FrmUsers.TblUserDataGridView.SelectedCells(1).Value Then
-                MsgBox("Seuls les administrateurs peuvent effectuer des modifications", MsgBoxStyle.Critical, "Attention")
-                Exit Sub
-            End If
             With ClassCon.mycommand
                 .Connection = ClassCon.sqlcon
                 .CommandText = "Update TblUser set pass=? where IDUser=?"
@@ -69,6 +69,8 @@ Public Class FrmChangePass
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
+            Case Keys.Enter
+                CmdSave_Click(Nothing, Nothing)
         End Select
     End Sub
 

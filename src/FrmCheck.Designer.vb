@@ -97,6 +97,7 @@ Partial Class FrmCheck
         Me.QueryCheckBindingNavigator.AddNewItem = Nothing
         Me.QueryCheckBindingNavigator.BindingSource = Me.QueryCheckBindingSource
         Me.QueryCheckBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.QueryCheckBindingNavigator.CountItemFormat = "de {0}"
         Me.QueryCheckBindingNavigator.DeleteItem = Nothing
         Me.QueryCheckBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.QueryCheckBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.CmdFilter, Me.ToolStripSeparator2, Me.CmdExit})

@@ -95,6 +95,7 @@ Partial Class FrmCompany
         Me.TblSocieteBindingNavigator.AddNewItem = Nothing
         Me.TblSocieteBindingNavigator.BindingSource = Me.TblSocieteBindingSource
         Me.TblSocieteBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblSocieteBindingNavigator.CountItemFormat = "de {0}"
         Me.TblSocieteBindingNavigator.DeleteItem = Nothing
         Me.TblSocieteBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblSocieteBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdLogo, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultCompany, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})
@@ -114,7 +115,6 @@ Partial Class FrmCompany
         '
         Me.TblSocieteBindingSource.DataMember = "TblSociete"
         Me.TblSocieteBindingSource.DataSource = Me.PrintCheckDataSet
-        Me.TblSocieteBindingSource.Sort = "cod_soc"
         '
         'PrintCheckDataSet
         '
@@ -563,7 +563,7 @@ Partial Class FrmCompany
         'LOGOPictureBox
         '
         Me.LOGOPictureBox.BackColor = System.Drawing.Color.White
-        Me.LOGOPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblSocieteBindingSource, "Logo", True))
+        Me.LOGOPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblSocieteBindingSource, "Logo", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.LOGOPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LOGOPictureBox.Location = New System.Drawing.Point(3, 17)
         Me.LOGOPictureBox.Name = "LOGOPictureBox"
@@ -608,6 +608,7 @@ Partial Class FrmCompany
         Me.TblSocieteBindingNavigator.PerformLayout()
         CType(Me.TblSocieteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PrintCheckDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblSocieteBindingSource.Sort = "cod_soc"
         Me.PnlHead.ResumeLayout(False)
         Me.PnlHead.PerformLayout()
         CType(Me.EtiPendu, System.ComponentModel.ISupportInitialize).EndInit()

@@ -22,6 +22,8 @@ Public Class FrmFilterCheck
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
+            Case Keys.Enter
+                CmdFilter_Click(Nothing, Nothing)
         End Select
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class FrmPrintCheck
 #Region "Form"
 
     Private Sub FrmPrintCheck_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
 #End Region
@@ -218,6 +218,11 @@ Partial Public Class FrmPrintCheck
         Loop
         ClassCon.SQLread.Close()
         ClassCon.mycommand.Parameters.Clear()
+        ' Mono (libgdiplus) places printed text in points but clips it in 1/100 inch: draw in points, scaled to 1/100 inch
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.ScaleTransform(0.72, 0.72)
+        End If
 
         sf = New StringFormat
         Fontord = New Font("Segoe UI", 11, FontStyle.Bold)

@@ -44,12 +44,14 @@ Public Class FrmSaveCompany
     End Sub
 
     ''' <summary>
-    ''' KeyPreview is on, so Escape closes the form whichever control has focus.
+    ''' KeyPreview is on, so Escape closes the form and Enter saves, whichever control has focus.
     ''' </summary>
     Private Sub FrmSaveCompany_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
+            Case Keys.Enter
+                CmdSave_Click(Nothing, Nothing)
         End Select
     End Sub
 

@@ -50,6 +50,8 @@ Public Class FrmSaveUsers
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
+            Case Keys.Enter
+                CmdSave_Click(Nothing, Nothing)
         End Select
     End Sub
 

@@ -15,6 +15,11 @@ Public Class LoginForm
             End Try
             My.Settings.edit_db_location = Nothing
             My.Settings.Save()
+            ' SauveParam.log is restored at each start, so it takes the new path and cleared flag.
+            Call ClassCon.Sauve_Param_Global()
+            Dim strlog As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+            strlog.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            strlog.Close()
         End If
 
         Try

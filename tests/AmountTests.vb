@@ -52,11 +52,14 @@ Public Class AmountTests
     End Sub
 
     <Fact>
-    Public Sub BtnPrint_RecordsChequeAndPrintsItAtTheBankPositions_PrinterChosenInSettings()
+    Public Sub BtnPrint_RecordsChequeAndPrintsPage_OnPrinterChosenInSettings()
         Dim settings = Global.PrintCheck.My.MySettings.Default
         Dim oldPrinter As String = settings.printer_default
         Dim oldMessage As String = settings.check_message
         Dim oldMode As String = settings.mnt_ltr
+        Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
+        ' The program runs in a French locale: amounts are recorded and printed with a decimal comma.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
         TestDb.Open()
         With ClassCon.mycommand
             .Connection = ClassCon.sqlcon
@@ -107,6 +110,7 @@ Public Class AmountTests
             settings.check_message = oldMessage
             settings.mnt_ltr = oldMode
             settings.Save()
+            Threading.Thread.CurrentThread.CurrentCulture = oldCulture
         End Try
     End Sub
 

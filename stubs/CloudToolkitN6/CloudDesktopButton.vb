@@ -139,6 +139,13 @@ Namespace Global.CloudToolkitN6
             MyBase.OnMouseUp(e)
         End Sub
 
+        Protected Overrides Sub OnClick(e As EventArgs)
+            ' Click can come before MouseUp and open a dialog: the tile is drawn released first.
+            _pressed = False
+            Refresh()
+            MyBase.OnClick(e)
+        End Sub
+
         Protected Overrides Sub OnPaint(e As System.Windows.Forms.PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g As System.Drawing.Graphics = e.Graphics
