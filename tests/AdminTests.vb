@@ -1,28 +1,6 @@
 ' Administration, activation, About and desktop shortcut, driven through the program's own forms.
 Public Class AdminTests
 
-    ' Closes each message box shown while the action runs and returns their captions.
-    Private Shared Function Answer_MsgBoxes(action As Action) As System.Collections.Generic.List(Of String)
-        Dim captions As New System.Collections.Generic.List(Of String)
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                        Dim f As Form = Application.OpenForms(i)
-                                        If f.GetType().Name = "MessageBoxForm" Then
-                                            captions.Add(f.Text)
-                                            f.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            action()
-        Finally
-            closer.Dispose()
-        End Try
-        Return captions
-    End Function
-
     <Fact>
     Public Sub Activation_RefusesWrongKey_AcceptedKeySwitchesMainWindow()
         Dim settings = Global.PrintCheck.My.MySettings.Default
@@ -32,12 +10,12 @@ Public Class AdminTests
             Using frm As New FrmActivation
                 frm.Show()
                 frm.TxtProductKey.Text = "TR-WRONG-KEY"
-                Assert.Equal({"Activation"}, Answer_MsgBoxes(Sub() frm.BtnValider.PerformClick()))
+                Assert.Equal({"Activation"}, Answer(DialogResult.Cancel, Sub() frm.BtnValider.PerformClick()))
                 Assert.Equal("TRIAL-KEY-PLACEHOLDER", settings.product_key)
                 Assert.True(frm.Visible)
 
                 frm.TxtProductKey.Text = "FULL-KEY-PLACEHOLDER"
-                Assert.Equal({"Activation"}, Answer_MsgBoxes(Sub() frm.BtnValider.PerformClick()))
+                Assert.Equal({"Activation"}, Answer(DialogResult.Cancel, Sub() frm.BtnValider.PerformClick()))
                 Assert.Equal("FULL-KEY-PLACEHOLDER", settings.product_key)
                 Assert.Equal(DockStyle.Fill, Global.PrintCheck.My.MyProject.Forms.FrmPrintCheck.PicPanelTitle.Dock)
                 Assert.False(frm.Visible)
@@ -98,7 +76,7 @@ Public Class AdminTests
         For Each f As String In If(Directory.Exists(desktop), Directory.GetFiles(desktop, "PrintCheck.*"), New String() {})
             File.Delete(f)
         Next
-        Answer_MsgBoxes(Sub() DesktopShortcut.CheckShortcut())
+        Answer(DialogResult.Cancel, Sub() DesktopShortcut.CheckShortcut())
         Dim links As String() = Directory.GetFiles(desktop, "PrintCheck.*")
         Assert.Single(links)
         Assert.Contains("PrintCheck.exe", File.ReadAllText(links(0)))

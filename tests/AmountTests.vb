@@ -1,19 +1,6 @@
 ' Amount in words (Envoyer, EnTexte), printing a cheque (BtnPrint) and the printer settings (FrmPrint).
 Public Class AmountTests
 
-    ' Answers Yes to each message box shown while the action runs.
-    Private Shared Sub Answer_Yes(ByVal action As Action)
-        Using answer As New Timer With {.Interval = 100}
-            AddHandler answer.Tick, Sub()
-                                        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                            If Application.OpenForms(i).GetType().Name = "MessageBoxForm" Then Application.OpenForms(i).DialogResult = DialogResult.Yes
-                                        Next
-                                    End Sub
-            answer.Start()
-            action()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub Envoyer_WritesAmountInWords_MillimesInDigitsOrInWords()
         Dim settings = Global.PrintCheck.My.MySettings.Default
@@ -51,16 +38,8 @@ Public Class AmountTests
         Assert.Equal(attendu, ModLettres.EnTexte(montant, 0, 2, 1))
     End Sub
 
-    <Fact>
-    Public Sub BtnPrint_RecordsChequeAndPrintsPage_OnPrinterChosenInSettings()
-        Dim settings = Global.PrintCheck.My.MySettings.Default
-        Dim oldPrinter As String = settings.printer_default
-        Dim oldMessage As String = settings.check_message
-        Dim oldMode As String = settings.mnt_ltr
-        Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
-        ' The program runs in a French locale: amounts are recorded and printed with a decimal comma.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
-        TestDb.Open()
+    ' A bank whose words go three on the first line.
+    Private Shared Sub AddBank()
         With ClassCon.mycommand
             .Connection = ClassCon.sqlcon
             .CommandText = "Insert into TblBanc(libbanc,mntxy,ltr1xy,ltr2xy,ordxy,datexy,ltr1nbr) values(?,?,?,?,?,?,?)"
@@ -71,6 +50,49 @@ Public Class AmountTests
             .ExecuteNonQuery()
             .Parameters.Clear()
         End With
+    End Sub
+
+    <Fact>
+    Public Sub BtnPreviewCheck_ShowsAmountAndWordsSplitAtTheBankCount()
+        Dim settings = Global.PrintCheck.My.MySettings.Default
+        Dim oldMode As String = settings.mnt_ltr
+        Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        TestDb.Open()
+        AddBank()
+        Dim preview = Global.PrintCheck.My.MyProject.Forms.FrmCheckPreview
+        Try
+            settings.mnt_ltr = Nothing
+            Using frm As New FrmPrintCheck, closer As New Timer With {.Interval = 100}
+                frm.Show()
+                frm.CmbBanc.SelectedIndex = frm.CmbBanc.FindStringExact("BANQUE TEST")
+                frm.TxtMontant.Text = "1250.500"
+                frm.TxtOrder.Text = "MOHAMED BEN ALI"
+                AddHandler closer.Tick, Sub() If preview.Visible Then preview.Close()
+                closer.Start()
+                frm.BtnPreviewCheck.PerformClick()
+            End Using
+            Assert.Equal("#1 250.500", preview.LblMontant.Text)
+            Assert.Equal("MILLE DEUX CENT ", preview.LblMontantLetter1.Text)
+            Assert.Equal("CINQUANTE DINARS 500 MILLIMES ", preview.LblMontantLetter2.Text)
+            Assert.Equal("MOHAMED BEN ALI", preview.LblOrder.Text)
+        Finally
+            settings.mnt_ltr = oldMode
+            Threading.Thread.CurrentThread.CurrentCulture = oldCulture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BtnPrint_RecordsChequeAndPrintsPage_OnPrinterChosenInSettings()
+        Dim settings = Global.PrintCheck.My.MySettings.Default
+        Dim oldPrinter As String = settings.printer_default
+        Dim oldMessage As String = settings.check_message
+        Dim oldMode As String = settings.mnt_ltr
+        Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
+        ' The program runs in a French locale: amounts are recorded and printed with a decimal comma.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        TestDb.Open()
+        AddBank()
         Try
             ' Settings: the printers Mono finds are listed and the one chosen is saved.
             Using frm As New FrmPrint
@@ -91,7 +113,7 @@ Public Class AmountTests
                 frm.TxtPlace.Text = "TUNIS"
                 Dim printed As Boolean = False
                 AddHandler frm.PrintCheck.PrintPage, Sub(s, e) printed = True
-                Answer_Yes(Sub() frm.BtnPrint_Click(Nothing, Nothing))
+                Answer(DialogResult.Yes, Sub() frm.BtnPrint_Click(Nothing, Nothing))
                 Assert.True(printed)
 
                 With ClassCon.mycommand

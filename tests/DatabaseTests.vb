@@ -15,7 +15,7 @@ Public Class DatabaseTests
         save.TxtDateX.Text = "370" : save.TxtDateY.Text = "373"
         save.TxtSharpNumber.Text = "3"
 
-        Assert.Equal({"Banques"}, TestDb.CloseMessageBoxes(Sub() Global.PrintCheck.My.MyProject.Forms.FrmBank.Action_Save()))
+        Assert.Equal({"Banques"}, Answer(DialogResult.Cancel, Sub() Global.PrintCheck.My.MyProject.Forms.FrmBank.Action_Save()))
 
         Dim ds As New PrintCheckDataSet
         Call New PrintCheckDataSetTableAdapters.TblBancTableAdapter().Fill(ds.TblBanc)

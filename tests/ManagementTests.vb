@@ -2,26 +2,6 @@
 ' dialogs) on a copy of the bundled database, through the dialogs' own save buttons.
 Public Class ManagementTests
 
-    ' Runs the action, answering each message box it shows with the given button; returns the
-    ' message boxes' captions.
-    Private Shared Function Answer(ByVal button As DialogResult, ByVal action As Action) As Collections.Generic.List(Of String)
-        Dim captions As New Collections.Generic.List(Of String)
-        Using answerer As New Timer With {.Interval = 100}
-            AddHandler answerer.Tick, Sub()
-                                          For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                              Dim box As Form = Application.OpenForms(i)
-                                              If box.GetType().Name = "MessageBoxForm" AndAlso box.Visible Then
-                                                  captions.Add(box.Text)
-                                                  box.DialogResult = button
-                                              End If
-                                          Next
-                                      End Sub
-            answerer.Start()
-            action()
-        End Using
-        Return captions
-    End Function
-
     ' Runs a form's private event handler, as a click on the control does.
     Private Shared Sub Click(ByVal form As Form, ByVal handler As String)
         form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {Nothing, EventArgs.Empty})

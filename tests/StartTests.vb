@@ -18,12 +18,12 @@ Public Class StartTests
 
             login.TxtUsername.Text = "admin"
             login.TxtPassword.Text = "faux"
-            Assert.Single(TestDb.CloseMessageBoxes(Sub() login.BtnValider.PerformClick()))
+            Assert.Single(Answer(DialogResult.Cancel, Sub() login.BtnValider.PerformClick()))
             Assert.True(login.Visible)
             Assert.False(main.Visible)
 
             login.TxtPassword.Text = "admin"
-            Assert.Empty(TestDb.CloseMessageBoxes(Sub() login.BtnValider.PerformClick()))
+            Assert.Empty(Answer(DialogResult.Cancel, Sub() login.BtnValider.PerformClick()))
             Assert.False(login.Visible)
             Assert.True(main.Visible)
             Assert.Equal("MA SOCIETE", main.LblCompany.Text)

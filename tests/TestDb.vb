@@ -11,19 +11,21 @@ Public Module TestDb
         ClassCon.EstablishConnection()
     End Sub
 
-    ' Runs the action and closes each message box it shows; returns their captions.
-    Public Function CloseMessageBoxes(ByVal action As Action) As Collections.Generic.List(Of String)
+    ' Runs the action, answering each message box it shows with the given button (Cancel closes
+    ' it); returns the message boxes' captions.
+    Public Function Answer(ByVal button As DialogResult, ByVal action As Action) As Collections.Generic.List(Of String)
         Dim captions As New Collections.Generic.List(Of String)
-        Using closer As New Timer With {.Interval = 100}
-            AddHandler closer.Tick, Sub()
-                                        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                            If Application.OpenForms(i).GetType().Name = "MessageBoxForm" Then
-                                                captions.Add(Application.OpenForms(i).Text)
-                                                Application.OpenForms(i).Close()
-                                            End If
-                                        Next
-                                    End Sub
-            closer.Start()
+        Using answerer As New Timer With {.Interval = 100}
+            AddHandler answerer.Tick, Sub()
+                                          For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+                                              Dim box As Form = Application.OpenForms(i)
+                                              If box.GetType().Name = "MessageBoxForm" AndAlso box.Visible Then
+                                                  captions.Add(box.Text)
+                                                  box.DialogResult = button
+                                              End If
+                                          Next
+                                      End Sub
+            answerer.Start()
             action()
         End Using
         Return captions
