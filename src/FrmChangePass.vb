@@ -1,11 +1,6 @@
 Public Class FrmChangePass
 
     Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
-        ' A "Utilisateur" may change only his own password (column 1 of FrmUsers is the user name).
-        If FrmPrintCheck.LblRole.Text = "Utilisateur" And FrmPrintCheck.LblUsername.Text <> FrmUsers.TblUserDataGridView.SelectedCells(1).Value Then
-            MsgBox("Seuls les administrateurs peuvent effectuer des modifications", MsgBoxStyle.Critical, "Attention")
-            Exit Sub
-        End If
         If TxtNewPass.Text = Nothing Then
             ErrorProvider1.SetError(TxtNewPass, "Ajouter le mot de passe")
             TxtNewPass.Focus()

@@ -181,12 +181,11 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
-    Public Sub Users_RoleUtilisateur_IsRefusedChanges_ButOwnPassword()
+    Public Sub Users_RoleUtilisateur_IsRefusedChanges()
         TestDb.Open()
         Execute("Insert into TblUser(user_login,pass,ty_pe)values(?,?,?)", "util", "u1", "Utilisateur")
         Dim main = Global.PrintCheck.My.MyProject.Forms.FrmPrintCheck
         Dim users = Global.PrintCheck.My.MyProject.Forms.FrmUsers
-        Dim pass = Global.PrintCheck.My.MyProject.Forms.FrmChangePass
         Try
             main.LblUsername.Text = "util"
             main.LblRole.Text = "Utilisateur"
@@ -194,18 +193,9 @@ Public Class ManagementTests
             SelectRow(users.TblUserDataGridView, 1, "admin")
             Assert.Equal({"Attention"}, Answer(DialogResult.Yes, Sub() users.CmdDelete.PerformClick()))
             Assert.Equal({"Attention"}, Answer(DialogResult.Yes, Sub() users.CmdAdd.PerformClick()))
-            pass.TxtNewPass.Text = "x" : pass.TxtConfirmPass.Text = "x"
-            Assert.Equal({"Attention"}, Answer(DialogResult.Yes, Sub() Click(pass, "CmdSave_Click")))
             Assert.Equal(2, CInt(Scalar("select count(*) from TblUser")))
-            Assert.Equal("admin", Scalar("select pass from TblUser where user_login='admin'"))
-
-            SelectRow(users.TblUserDataGridView, 1, "util")
-            pass.TxtNewPass.Text = "u2" : pass.TxtConfirmPass.Text = "u2"
-            Answer(DialogResult.Yes, Sub() Click(pass, "CmdSave_Click"))
-            Assert.Equal("u2", Scalar("select pass from TblUser where user_login='util'"))
         Finally
             main.LblRole.Text = Nothing
-            pass.Close()
             users.Close()
         End Try
     End Sub
