@@ -40,16 +40,7 @@ Public Class AmountTests
 
     ' A bank whose words go three on the first line.
     Private Shared Sub AddBank()
-        With ClassCon.mycommand
-            .Connection = ClassCon.sqlcon
-            .CommandText = "Insert into TblBanc(libbanc,mntxy,ltr1xy,ltr2xy,ordxy,datexy,ltr1nbr) values(?,?,?,?,?,?,?)"
-            .Parameters.Clear()
-            For Each value As String In {"BANQUE TEST", "400/170", "577/227", "400/253", "370/283", "370/373", "3"}
-                .Parameters.AddWithValue("@v", value)
-            Next
-            .ExecuteNonQuery()
-            .Parameters.Clear()
-        End With
+        Execute("Insert into TblBanc(libbanc,mntxy,ltr1xy,ltr2xy,ordxy,datexy,ltr1nbr) values(?,?,?,?,?,?,?)", "BANQUE TEST", "400/170", "577/227", "400/253", "370/283", "370/373", "3")
     End Sub
 
     <Fact>

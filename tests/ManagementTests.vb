@@ -2,44 +2,6 @@
 ' dialogs) on a copy of the bundled database, through the dialogs' own save buttons.
 Public Class ManagementTests
 
-    ' Runs a form's private event handler, as a click on the control does.
-    Private Shared Sub Click(ByVal form As Form, ByVal handler As String)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {Nothing, EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        With ClassCon.mycommand
-            .Connection = ClassCon.sqlcon
-            .Parameters.Clear()
-            .CommandText = sql
-            ClassCon.SQLread = .ExecuteReader()
-        End With
-        Dim value As Object = Nothing
-        If ClassCon.SQLread.Read() Then value = ClassCon.SQLread(0)
-        ClassCon.SQLread.Close()
-        Return value
-    End Function
-
-    Private Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        With ClassCon.mycommand
-            .Connection = ClassCon.sqlcon
-            .Parameters.Clear()
-            .CommandText = sql
-            For i As Integer = 0 To values.Length - 1
-                .Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            .ExecuteNonQuery()
-            .Parameters.Clear()
-        End With
-    End Sub
-
-    Private Shared Sub SelectRow(ByVal grid As DataGridView, ByVal column As Integer, ByVal value As String)
-        For Each row As DataGridViewRow In grid.Rows
-            If CStr(row.Cells(column).Value) = value Then grid.CurrentCell = row.Cells(1)
-        Next
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub Bank_EditedDefaultBank_KeepsBeingTheDefault()
         Dim settings = Global.PrintCheck.My.MySettings.Default

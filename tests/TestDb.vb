@@ -1,10 +1,16 @@
-' Test helper: each call writes the bundled database (My.Resources.PrintCheck) into a fresh temp
-' folder, points str_db_path at it and opens it through ClassCon, as the program does at login.
+' Test helpers. Open writes the bundled database (My.Resources.PrintCheck) into a fresh temp
+' folder, points str_db_path at it and opens it through ClassCon, as the program does at login;
+' the others answer message boxes, run the forms' handlers and reach that database.
 Public Module TestDb
 
-    Public Sub Open()
+    Public Function NewFolder() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "PrintCheckTest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    Public Sub Open()
+        Dim folder As String = NewFolder()
         File.WriteAllBytes(Path.Combine(folder, "PrintCheck.mdb"), Global.PrintCheck.My.Resources.Resources.PrintCheck)
         ClassCon.CloseConnection()
         Global.PrintCheck.My.MySettings.Default.str_db_path = folder
@@ -30,5 +36,42 @@ Public Module TestDb
         End Using
         Return captions
     End Function
+    ' Runs a form's private event handler, as a click on the control does.
+    Public Sub Click(ByVal form As Form, ByVal handler As String)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {Nothing, EventArgs.Empty})
+    End Sub
+
+    Public Function Scalar(ByVal sql As String) As Object
+        With ClassCon.mycommand
+            .Connection = ClassCon.sqlcon
+            .Parameters.Clear()
+            .CommandText = sql
+            ClassCon.SQLread = .ExecuteReader()
+        End With
+        Dim value As Object = Nothing
+        If ClassCon.SQLread.Read() Then value = ClassCon.SQLread(0)
+        ClassCon.SQLread.Close()
+        Return value
+    End Function
+
+    Public Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        With ClassCon.mycommand
+            .Connection = ClassCon.sqlcon
+            .Parameters.Clear()
+            .CommandText = sql
+            For i As Integer = 0 To values.Length - 1
+                .Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            .ExecuteNonQuery()
+            .Parameters.Clear()
+        End With
+    End Sub
+
+    Public Sub SelectRow(ByVal grid As DataGridView, ByVal column As Integer, ByVal value As String)
+        For Each row As DataGridViewRow In grid.Rows
+            If CStr(row.Cells(column).Value) = value Then grid.CurrentCell = row.Cells(1)
+        Next
+        Application.DoEvents()
+    End Sub
 
 End Module

@@ -70,12 +70,6 @@ Public Class UpdateTests
         Loop
     End Sub
 
-    Private Shared Function NewFolder() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "PrintCheckUpdate-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     Private Shared Function RandomBytes(ByVal count As Integer) As Byte()
         Dim bytes(count - 1) As Byte
         Call New Random(count).NextBytes(bytes)
