@@ -66,7 +66,8 @@ Public Class FrmUsers
             MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)
         End Try
     End Sub
-    Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
+    ' Picking a role in the DropDownList raises no TextChanged under Mono, so SelectedIndexChanged filters too.
+    Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged, TxtSearch.SelectedIndexChanged
         Try
             If TxtSearch.Text <> Nothing Then
                 Dim S As String = System.Text.RegularExpressions.Regex.Replace(TxtSearch.Text, "'", "''")

@@ -143,7 +143,7 @@ Public Class ManagementTests
     End Sub
 
     <Fact>
-    Public Sub Users_RoleUtilisateur_IsRefusedChanges()
+    Public Sub Users_RoleUtilisateur_IsRefusedChanges_SearchByRoleListsThatRoleOnly()
         TestDb.Open()
         Execute("Insert into TblUser(user_login,pass,ty_pe)values(?,?,?)", "util", "u1", "Utilisateur")
         Dim main = Global.PrintCheck.My.MyProject.Forms.FrmPrintCheck
@@ -156,6 +156,12 @@ Public Class ManagementTests
             Assert.Equal({"Attention"}, Answer(DialogResult.Yes, Sub() users.CmdDelete.PerformClick()))
             Assert.Equal({"Attention"}, Answer(DialogResult.Yes, Sub() users.CmdAdd.PerformClick()))
             Assert.Equal(2, CInt(Scalar("select count(*) from TblUser")))
+
+            ' Picked as a user picks it, not typed.
+            users.CmbSearchBy.SelectedIndex = 3
+            users.TxtSearch.SelectedIndex = 1
+            Assert.Equal(1, users.TblUserBindingSource.Count)
+            Assert.Equal("util", users.TblUserBindingSource.Current("user_login"))
         Finally
             main.LblRole.Text = Nothing
             users.Close()
