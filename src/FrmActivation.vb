@@ -3,6 +3,11 @@ Public Class FrmActivation
         ' The administration screen checks and saves the key and updates the main window.
         My.Forms.FrmAdmin.Check_Product_Key(TxtProductKey.Text)
         If My.Settings.product_key = TxtProductKey.Text Then
+            ' SauveParam.log is restored at each start, so it takes the accepted key.
+            Call ClassCon.Sauve_Param_Global()
+            Dim strlog As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+            strlog.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            strlog.Close()
             Me.Close()
         End If
     End Sub

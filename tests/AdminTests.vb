@@ -2,10 +2,12 @@
 Public Class AdminTests
 
     <Fact>
-    Public Sub Activation_RefusesWrongKey_AcceptedKeySwitchesMainWindow()
+    Public Sub Activation_RefusesWrongKey_AcceptedKeySwitchesMainWindowAndIsSavedForTheNextStart()
         Dim settings = Global.PrintCheck.My.MySettings.Default
         Dim oldKey As String = settings.product_key
+        Dim log As String = AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log"
         Try
+            File.Delete(log)
             settings.product_key = "TRIAL-KEY-PLACEHOLDER"
             Using frm As New FrmActivation
                 frm.Show()
@@ -13,14 +15,17 @@ Public Class AdminTests
                 Assert.Equal({"Activation"}, Answer(DialogResult.Cancel, Sub() frm.BtnValider.PerformClick()))
                 Assert.Equal("TRIAL-KEY-PLACEHOLDER", settings.product_key)
                 Assert.True(frm.Visible)
+                Assert.False(File.Exists(log))
 
                 frm.TxtProductKey.Text = "FULL-KEY-PLACEHOLDER"
                 Assert.Equal({"Activation"}, Answer(DialogResult.Cancel, Sub() frm.BtnValider.PerformClick()))
                 Assert.Equal("FULL-KEY-PLACEHOLDER", settings.product_key)
                 Assert.Equal(DockStyle.Fill, Global.PrintCheck.My.MyProject.Forms.FrmPrintCheck.PicPanelTitle.Dock)
                 Assert.False(frm.Visible)
+                Assert.Equal("FULL-KEY-PLACEHOLDER", File.ReadAllText(log).Split("|"c)(6))
             End Using
         Finally
+            File.Delete(log)
             settings.product_key = oldKey
             settings.Save()
         End Try
