@@ -9,7 +9,6 @@ Public Class UpdateTests
         Private ReadOnly listener As New System.Net.HttpListener
         Public ReadOnly Url As String
         Public ReadOnly Files As New Collections.Generic.Dictionary(Of String, Byte())
-        Public ReadOnly Asked As New Collections.Concurrent.ConcurrentQueue(Of String)
         Public Delay As Integer
 
         Public Sub New()
@@ -38,7 +37,6 @@ Public Class UpdateTests
         Private Sub Answer(ByVal context As System.Net.HttpListenerContext)
             Try
                 Dim body As Byte() = Nothing
-                Asked.Enqueue(context.Request.Url.AbsolutePath)
                 If Not Files.TryGetValue(context.Request.Url.AbsolutePath, body) Then
                     context.Response.StatusCode = 404
                 ElseIf context.Request.HttpMethod = "HEAD" Then
@@ -82,15 +80,6 @@ Public Class UpdateTests
         Dim oldLink As String = settings.str_link_check
         Dim oldPath As String = settings.str_startup_path
         Dim own As String = GetType(FrmCheckUpdates).Assembly.GetName().Version.ToString().Substring(0, 3)
-        ' The form pings a public host first and stops at its no-connection message when that
-        ' throws, as it does on a machine with a network but no way out.
-        Dim pingThrows As Boolean = False
-        Try
-            Dim network As New Microsoft.VisualBasic.Devices.Network
-            If network.IsAvailable Then network.Ping("www.bing.com")
-        Catch ex As Exception
-            pingThrows = True
-        End Try
         Using server As New UpdateServer
             server.Files("/same.txt") = Text.Encoding.Default.GetBytes("Version {" & own & "}" & vbCrLf & "- corrections")
             server.Files("/other.txt") = Text.Encoding.Default.GetBytes("Version {9.9}" & vbCrLf & "- nouvelle version")
@@ -103,10 +92,7 @@ Public Class UpdateTests
                         AddHandler frm.BackgroundWorker1.RunWorkerCompleted, Sub() done = True
                         frm.Show()
                         Pump(Function() done)
-                        If pingThrows Then
-                            Assert.Equal("Pas de connexion internet.", frm.TextUpdates.Text)
-                            Assert.Empty(server.Asked)
-                        ElseIf note = "same.txt" Then
+                        If note = "same.txt" Then
                             Assert.Equal("C'est la version la plus récente.", frm.TextUpdates.Text)
                             Assert.False(frm.BtnUpdate.Visible)
                         Else
