@@ -62,6 +62,7 @@ Public Class ClassCon
     Public Shared Function OpenConnection() As Boolean
         Try
             sqlcon.Open()
+            Return True
         Catch ex As Exception
 
         End Try
@@ -71,6 +72,7 @@ Public Class ClassCon
     Public Shared Function CloseConnection() As Boolean
         Try
             sqlcon.Close()
+            Return True
         Catch ex As Exception
 
         End Try

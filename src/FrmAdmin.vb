@@ -7,7 +7,7 @@ Imports System.Data.OleDb
 Public Class FrmAdmin
     'Form load 
     Private Sub FrmAdmin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TxtTitle.Text = My.Application.Info.Title + " " + String.Format("Version {0}", "{" + My.Application.Info.Version.ToString.Substring(0, 3) + "}") + " " + My.Application.Info.Copyright
+        TxtTitle.Text = My.Application.Info.Title + " " + String.Format("Version {0}", "{" + My.Application.Info.Version.ToString(2) + "}") + " " + My.Application.Info.Copyright
         ' VB treats an empty string as equal to Nothing, so an unset or empty key both count as
         ' not activated. Any key containing "TR" counts as a trial.
         If My.Settings.product_key = Nothing Then
@@ -218,6 +218,7 @@ Public Class FrmAdmin
                 My.Computer.FileSystem.WriteAllBytes(AppDomain.CurrentDomain.BaseDirectory & "PrintCheck.mdb", My.Resources.PrintCheck, False)
                 My.Settings.str_db_path = Nothing
                 My.Settings.Save()
+                LblDBLoacation.Text = Application.StartupPath
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Base de données", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

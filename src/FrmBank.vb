@@ -311,7 +311,10 @@ Public Class FrmBank
 
         degrad.RotateTransform(a)
 
-        e.Graphics.DrawString("Banques", New Font("Calibri", 38, FontStyle.Bold), degrad, 0, 0)
+        Dim police As New Font("Calibri", 38, FontStyle.Bold)
+        e.Graphics.DrawString("Banques", police, degrad, 0, 0)
+        police.Dispose()
+        degrad.Dispose()
 
         e.Graphics.RotateTransform(-90)
 

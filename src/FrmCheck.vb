@@ -67,7 +67,10 @@ Public Class FrmCheck
         ' The brush gradient rotates by ClassCon.a, so the title's colors turn a little on every
         ' repaint.
         Pinceau.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Chèques", New Font("Calibri", 38.0!, FontStyle.Bold), Pinceau, 0.0!, 0.0!)
+        Dim police As New Font("Calibri", 38.0!, FontStyle.Bold)
+        e.Graphics.DrawString("Chèques", police, Pinceau, 0.0!, 0.0!)
+        police.Dispose()
+        Pinceau.Dispose()
         e.Graphics.RotateTransform(-90)
 
     End Sub

@@ -62,7 +62,7 @@ Public Class FrmCheckUpdates
             ' Text without "Version" means no note was read, including the case where the download
             ' failed and left the waiting message.
             If TextUpdates.Text.Contains("Version") Then
-                If TextUpdates.Text.Contains(String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")) Then
+                If TextUpdates.Text.Contains(String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")) Then
                     LogoPictureBox.Image = My.Resources.like128
                     BtnUpdate.Hide()
                     TextUpdates.Text = "C'est la version la plus récente."
@@ -96,7 +96,7 @@ Public Class FrmCheckUpdates
         Me.LogoPictureBox.Image = My.Resources.animatedcat_updates
         Me.TextUpdates.Text = "Veuillez patientez,vérification des mises à jour en cours..."
         Me.LabelProductName.Text = My.Application.Info.Title
-        Me.LabelVersion.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")
+        Me.LabelVersion.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")
         Me.LabelCopyright.Text = My.Application.Info.Copyright
         Me.LabelCompanyName.Text = My.Application.Info.CompanyName
         Me.TextBoxDescription.Text = My.Application.Info.Description

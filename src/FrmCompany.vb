@@ -399,7 +399,10 @@ Public Class FrmCompany
         Dim r1 As New Rectangle(0, 0, Me.EtiPendu.Width, Me.EtiPendu.Height)
         Dim degrade As New LinearGradientBrush(r1, Color.White, Color.Red, LinearGradientMode.Vertical)
         degrade.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Société", New Font("Calibri", 38, FontStyle.Bold), degrade, 0, 0)
+        Dim police As New Font("Calibri", 38, FontStyle.Bold)
+        e.Graphics.DrawString("Société", police, degrade, 0, 0)
+        police.Dispose()
+        degrade.Dispose()
         e.Graphics.RotateTransform(-90.0F)
     End Sub
 
@@ -456,7 +459,7 @@ Public Class FrmCompany
             Try
 
                 'Create Bitmap
-                Dim myImage As Image = New Bitmap(fd.FileName)
+                Dim myImage As Image = New Bitmap(New MemoryStream(File.ReadAllBytes(fd.FileName)))
 
                 'Attach the picture in PictureBox
                 LOGOPictureBox.Image = myImage

@@ -16,12 +16,14 @@ Public Class FrmConnection
 
     Private Sub BtnValider_Click(sender As Object, e As EventArgs) Handles BtnValider.Click
         Try
-            If TxtPassword.Text = "osp2014" Then
+            ' Only the SHA-256 of each password is kept in the program.
+            Dim hash As String = BitConverter.ToString(System.Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(TxtPassword.Text))).Replace("-", "")
+            If hash = "54AEF6ABE998079D5F5F8DD53AD654466986112DC2E0149E1B39F67B3E118868" Then
                 Me.Close()
                 ' The administration screen is shown modally from inside this click, so the
                 ' handler returns only after it closes.
                 My.Forms.FrmAdmin.ShowDialog()
-            ElseIf TxtPassword.Text = "appsecurity" Then
+            ElseIf hash = "AAD1B4DB34D3CCB1C0DE0BA1541E2A03D37B26DD7AB816994A0D2CED1A5DB99C" Then
                 My.Settings.str_security += 1
 
                 My.Settings().str_init_sec = Nothing

@@ -95,7 +95,9 @@ Public Class FrmDownloader
             strFicherSauveParam.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
             strFicherSauveParam.Close()
         Catch ex As Exception
-
+            ' Installing now would lose the settings that could not be saved.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)
+            Exit Sub
         End Try
         If My.Settings.auto_update = Nothing Then
             If Not System.IO.Directory.Exists(My.Settings.str_startup_path) Then

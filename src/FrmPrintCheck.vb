@@ -24,7 +24,7 @@ Partial Public Class FrmPrintCheck
         TblSocieteBindingSource.Filter = "Lib_Soc ='" & Replace(LoginForm.CmbCompany.Text, "'", "''") & "'"
         TblSocieteTableAdapter.Fill(PrintCheckDataSet.TblSociete)
         Me.Text = My.Application.Info.Title
-        TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")
+        TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")
         TxtCopyright.Text = My.Application.Info.Copyright
         TblBancTableAdapter.Fill(PrintCheckDataSet.TblBanc)
         LblDateTime.Text = Today.ToLongDateString.ToUpper & " - " & TimeOfDay.ToShortTimeString
@@ -81,6 +81,8 @@ Partial Public Class FrmPrintCheck
 
         End If
         word = Replace(word, ",", Sep)
+        ' A lone dot makes no number where the separator is a comma: it reads as zero.
+        If Not IsNumeric(word) Then word = "0"
 
         If My.Settings.mnt_ltr = Nothing Then
             Call Get_Dec()
@@ -234,7 +236,7 @@ Partial Public Class FrmPrintCheck
         line = New Pen(Color.Transparent)
         e.Graphics.DrawRectangle(line, CInt(ltrxy(0)), CInt(ltrxy(1)), 650, 20)
         sf.Alignment = StringAlignment.Far
-        Mnt = CDec(Replace(TxtMontant.Text.ToString, ".", ","))
+        Mnt = CDec(Replace(TxtMontant.Text.ToString, ".", Sep))
         Mnt = Math.Round(Mnt, 3)
         Mnt = Mnt.ToString("f3")
         If Mnt.ToString.Length > 7 Then
@@ -427,7 +429,7 @@ Partial Public Class FrmPrintCheck
             .CommandText = "Insert into TblCheck(mntcheck,ordercheck,idbanc,iduser,numcheck,propcheck,placecheck,datecheck,heurecheck,cod_soc)" & _
                     "values(?,?,?,?,?,?,?,?,?,?)"
             .Parameters.Clear()
-            .Parameters.AddWithValue("@mntcheck", Replace(TxtMontant.Text, ".", ","))
+            .Parameters.AddWithValue("@mntcheck", Replace(TxtMontant.Text, ".", Sep))
             .Parameters.AddWithValue("@ordercheck", TxtOrder.Text)
             .Parameters.AddWithValue("@idbanc", Convert.ToString(CmbBanc.Tag))
             .Parameters.AddWithValue("@iduser", Convert.ToString(LblUsername.Tag))
@@ -476,7 +478,7 @@ Partial Public Class FrmPrintCheck
             End If
             Envoyer()
             Dim Mnt As Decimal
-            Mnt = CDec(Replace(TxtMontant.Text.ToString, ".", ","))
+            Mnt = CDec(Replace(TxtMontant.Text.ToString, ".", Sep))
             Mnt = Math.Round(Mnt, 3)
             Mnt = Mnt.ToString("f3")
 

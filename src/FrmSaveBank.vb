@@ -29,6 +29,14 @@ Public Class FrmSaveBank
         If TxtDateX.Text = Nothing Then TxtDateX.Text = "0"
         If TxtDateY.Text = Nothing Then TxtDateY.Text = "0"
         If TxtSharpNumber.Text = Nothing Then TxtSharpNumber.Text = "0"
+        ' A position box may hold minus signs that make no number, such as "-" or "1-2".
+        For Each position As TextBox In {TxtMntX, TxtMntY, TxtSharpX, TxtSharpY, TxtLetterX, TxtLetterY, TxtOrderX, TxtOrderY}
+            If Not IsNumeric(position.Text) Then
+                ErrorProvider1.SetError(position, "Saisir un nombre entier")
+                position.Focus()
+                Exit Sub
+            End If
+        Next
         ' Re-parsing rewrites each box in canonical form, e.g. "007" becomes "7"; MaxLength 5
         ' keeps every value well inside Integer range.
         TxtMntX.Text = CInt(TxtMntX.Text)

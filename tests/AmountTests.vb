@@ -5,6 +5,7 @@ Public Class AmountTests
     Public Sub Envoyer_WritesAmountInWords_MillimesInDigitsOrInWords()
         Dim settings = Global.PrintCheck.My.MySettings.Default
         Dim oldMode As String = settings.mnt_ltr
+        Dim oldCulture = UseCulture("fr-FR")
         TestDb.Open()
         Using frm As New FrmPrintCheck
             Try
@@ -16,8 +17,11 @@ Public Class AmountTests
                 settings.mnt_ltr = "mnt_ltr"
                 frm.TxtMontant.Text = "1250.5"
                 Assert.Equal("MILLE DEUX CENT CINQUANTE DINARS CINQ CENTS MILLIMES", frm.TxtMontantLetter.Text)
+                frm.TxtMontant.Text = "."
+                Assert.Equal("ZERO DINAR", frm.TxtMontantLetter.Text)
             Finally
                 settings.mnt_ltr = oldMode
+                UseCulture(oldCulture.Name)
             End Try
         End Using
     End Sub
@@ -48,28 +52,31 @@ Public Class AmountTests
         Dim settings = Global.PrintCheck.My.MySettings.Default
         Dim oldMode As String = settings.mnt_ltr
         Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
         TestDb.Open()
         AddBank()
         Dim preview = Global.PrintCheck.My.MyProject.Forms.FrmCheckPreview
         Try
             settings.mnt_ltr = Nothing
-            Using frm As New FrmPrintCheck, closer As New Timer With {.Interval = 100}
-                frm.Show()
-                frm.CmbBanc.SelectedIndex = frm.CmbBanc.FindStringExact("BANQUE TEST")
-                frm.TxtMontant.Text = "1250.500"
-                frm.TxtOrder.Text = "MOHAMED BEN ALI"
-                AddHandler closer.Tick, Sub() If preview.Visible Then preview.Close()
-                closer.Start()
-                frm.BtnPreviewCheck.PerformClick()
-            End Using
-            Assert.Equal("#1 250.500", preview.LblMontant.Text)
-            Assert.Equal("MILLE DEUX CENT ", preview.LblMontantLetter1.Text)
-            Assert.Equal("CINQUANTE DINARS 500 MILLIMES ", preview.LblMontantLetter2.Text)
-            Assert.Equal("MOHAMED BEN ALI", preview.LblOrder.Text)
+            ' With a decimal comma, then with a decimal dot.
+            For Each culture As String In {"fr-FR", "en-US"}
+                UseCulture(culture)
+                Using frm As New FrmPrintCheck, closer As New Timer With {.Interval = 100}
+                    frm.Show()
+                    frm.CmbBanc.SelectedIndex = frm.CmbBanc.FindStringExact("BANQUE TEST")
+                    frm.TxtMontant.Text = "1250.500"
+                    frm.TxtOrder.Text = "MOHAMED BEN ALI"
+                    AddHandler closer.Tick, Sub() If preview.Visible Then preview.Close()
+                    closer.Start()
+                    frm.BtnPreviewCheck.PerformClick()
+                End Using
+                Assert.Equal("#1 250.500", preview.LblMontant.Text)
+                Assert.Equal("MILLE DEUX CENT ", preview.LblMontantLetter1.Text)
+                Assert.Equal("CINQUANTE DINARS 500 MILLIMES ", preview.LblMontantLetter2.Text)
+                Assert.Equal("MOHAMED BEN ALI", preview.LblOrder.Text)
+            Next
         Finally
             settings.mnt_ltr = oldMode
-            Threading.Thread.CurrentThread.CurrentCulture = oldCulture
+            UseCulture(oldCulture.Name)
         End Try
     End Sub
 
@@ -79,9 +86,8 @@ Public Class AmountTests
         Dim oldPrinter As String = settings.printer_default
         Dim oldMessage As String = settings.check_message
         Dim oldMode As String = settings.mnt_ltr
-        Dim oldCulture = Threading.Thread.CurrentThread.CurrentCulture
         ' The program runs in a French locale: amounts are recorded and printed with a decimal comma.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Dim oldCulture = UseCulture("fr-FR")
         TestDb.Open()
         AddBank()
         Try
@@ -123,7 +129,7 @@ Public Class AmountTests
             settings.check_message = oldMessage
             settings.mnt_ltr = oldMode
             settings.Save()
-            Threading.Thread.CurrentThread.CurrentCulture = oldCulture
+            UseCulture(oldCulture.Name)
         End Try
     End Sub
 

@@ -28,8 +28,9 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub RecordedCheque_ComesBackTypedAsJetGivesIt()
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Dim culture = UseCulture("fr-FR")
+        ' The main window's Load takes the decimal separator from the culture.
+        Sep = ","
         Try
             TestDb.Open()
             Dim main = Global.PrintCheck.My.MyProject.Forms.FrmPrintCheck
@@ -54,7 +55,7 @@ Public Class DatabaseTests
             Assert.Equal("admin", cheque("User_Login"))
             Assert.Equal("MA SOCIETE", cheque("Lib_Soc"))
         Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
+            UseCulture(culture.Name)
         End Try
     End Sub
 

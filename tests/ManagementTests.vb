@@ -214,6 +214,7 @@ Public Class ManagementTests
         TestDb.Open()
         Dim company = Global.PrintCheck.My.MyProject.Forms.FrmSaveCompany
         Dim user = Global.PrintCheck.My.MyProject.Forms.FrmSaveUsers
+        Dim bank = Global.PrintCheck.My.MyProject.Forms.FrmSaveBank
         Try
             company.CmdSave.Tag = "ADD"
             company.Cod_socTextBox.Text = "003"
@@ -229,9 +230,17 @@ Public Class ManagementTests
             Assert.Empty(Answer(DialogResult.Yes, Sub() Click(user, "CmdSave_Click")))
             Assert.NotEqual("", user.ErrorProvider1.GetError(user.TxtPassword))
             Assert.Equal(1, CInt(Scalar("select count(*) from TblUser")))
+
+            bank.CmdSave.Tag = "ADD"
+            bank.TxtLibelle.Text = "BNA"
+            bank.TxtMntX.Text = "1-2"
+            Assert.Empty(Answer(DialogResult.Yes, Sub() Click(bank, "CmdSave_Click")))
+            Assert.NotEqual("", bank.ErrorProvider1.GetError(bank.TxtMntX))
+            Assert.Equal(0, CInt(Scalar("select count(*) from TblBanc")))
         Finally
             company.Close()
             user.Close()
+            bank.Close()
         End Try
     End Sub
 

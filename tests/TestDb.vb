@@ -36,6 +36,14 @@ Public Module TestDb
         End Using
         Return captions
     End Function
+    ' Sets the culture for the thread and for Application, which under Mono keeps its own copy;
+    ' returns the thread's culture before.
+    Public Function UseCulture(ByVal name As String) As Globalization.CultureInfo
+        Dim old As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Application.CurrentCulture = Threading.Thread.CurrentThread.CurrentCulture
+        Return old
+    End Function
     ' Runs a form's private event handler, as a click on the control does.
     Public Sub Click(ByVal form As Form, ByVal handler As String)
         form.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {Nothing, EventArgs.Empty})
