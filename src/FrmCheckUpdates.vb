@@ -35,6 +35,8 @@ Public Class FrmCheckUpdates
                 TextUpdates.Text = ex.Message
                 Exit Sub
             End If
+        Finally
+            If do1 IsNot Nothing Then do1.Dispose()
         End Try
     End Sub
     Public Function BackgroundProcessLogicMethod(ByVal bw As System.ComponentModel.BackgroundWorker) As Short

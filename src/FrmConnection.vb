@@ -39,7 +39,7 @@ Public Class FrmConnection
                     strlog.Close()
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Administration")
                 End Try
 
                 Me.Close()

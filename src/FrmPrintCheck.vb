@@ -261,12 +261,14 @@ Partial Public Class FrmPrintCheck
             i += 1
         Next word
         Rect = New RectangleF(CInt(ltr1xy(0)), CInt(ltr1xy(1)), 350, 20)
+        line.Dispose()
         line = New Pen(Color.Transparent)
         e.Graphics.DrawRectangle(line, CInt(ltr1xy(0)), CInt(ltr1xy(1)), 350, 20)
         sf.Alignment = StringAlignment.Center
         e.Graphics.DrawString(ltr1, Fontltr1, Brushes.Black, Rect, sf)
 
         Rect = New RectangleF(CInt(ltr2xy(0)), CInt(ltr2xy(1)), 650, 20)
+        line.Dispose()
         line = New Pen(Color.Transparent)
         e.Graphics.DrawRectangle(line, CInt(ltr2xy(0)), CInt(ltr2xy(1)), 650, 20)
         sf.Alignment = StringAlignment.Near
@@ -275,6 +277,7 @@ Partial Public Class FrmPrintCheck
         If TxtOrder.Text <> Nothing Then
 
             Rect = New RectangleF(CInt(ordxy(0)), CInt(ordxy(1)), 650, 20)
+            line.Dispose()
             line = New Pen(Color.Transparent)
             e.Graphics.DrawRectangle(line, CInt(ordxy(0)), CInt(ordxy(1)), 650, 20)
             sf.Alignment = StringAlignment.Center
@@ -284,10 +287,18 @@ Partial Public Class FrmPrintCheck
 
         
         Rect = New RectangleF(CInt(datexy(0)), CInt(datexy(1)), 650, 20)
+        line.Dispose()
         line = New Pen(Color.Transparent)
         e.Graphics.DrawRectangle(line, CInt(datexy(0)), CInt(datexy(1)), 650, 20)
         sf.Alignment = StringAlignment.Center
         e.Graphics.DrawString(TxtPlace.Text & "         " & DTP1.Value.ToShortDateString, Fontdate, Brushes.Black, Rect, sf)
+        line.Dispose()
+        sf.Dispose()
+        FontMnt.Dispose()
+        Fontltr1.Dispose()
+        Fontltr2.Dispose()
+        Fontord.Dispose()
+        Fontdate.Dispose()
 
     End Sub
 

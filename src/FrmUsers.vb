@@ -242,7 +242,10 @@ Public Class FrmUsers
         Dim Rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Dim linearbrush As New System.Drawing.Drawing2D.LinearGradientBrush(Rect, Color.White, Color.Red, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         linearbrush.RotateTransform(a)
-        e.Graphics.DrawString("Utilisateurs", New Font("Calibri", 38, FontStyle.Bold), linearbrush, 0, 0)
+        Dim police As New Font("Calibri", 38, FontStyle.Bold)
+        e.Graphics.DrawString("Utilisateurs", police, linearbrush, 0, 0)
+        police.Dispose()
+        linearbrush.Dispose()
         e.Graphics.RotateTransform(-90)
     End Sub
     Private Sub BindingNavigatorCountItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorCountItem.TextChanged
