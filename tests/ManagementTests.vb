@@ -68,8 +68,7 @@ Public Class ManagementTests
 
     <Fact>
     Public Sub ChequeHistory_FiltersByOneDayOrBetweenTwoDays()
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Dim culture = UseCulture("fr-FR")
         TestDb.Open()
         For Each day As Date In {#12/10/2026#, #12/12/2026#, #12/15/2026#}
             Execute("Insert into TblCheck(mntcheck,idbanc,iduser,datecheck,numcheck,cod_soc)values(?,?,?,?,?,?)", 10D, 1, 1, day, day.Day.ToString, "001")
@@ -96,7 +95,7 @@ Public Class ManagementTests
         Finally
             filter.Close()
             history.Close()
-            Threading.Thread.CurrentThread.CurrentCulture = culture
+            UseCulture(culture.Name)
         End Try
     End Sub
 
