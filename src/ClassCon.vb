@@ -9,7 +9,7 @@ Public Class ClassCon
     Public Shared sqlcon As New OleDbConnection
     Public Shared mycommand As New OleDbCommand
     Public Shared SQLread As OleDbDataReader
-    Public Shared a As Single
+    Public Shared GradientAngle As Single
     Public Shared strSQL As String
     Public Shared dR As MySqlDataReader
     Public Shared Server As String

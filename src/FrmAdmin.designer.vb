@@ -24,7 +24,7 @@ Partial Class FrmAdmin
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmAdmin))
         Me.LinkProductKey = New System.Windows.Forms.LinkLabel()
-        Me.LblDBLoacation = New System.Windows.Forms.Label()
+        Me.LblDBLocation = New System.Windows.Forms.Label()
         Me.LinkDatabase = New System.Windows.Forms.LinkLabel()
         Me.TxtTitle = New System.Windows.Forms.Label()
         Me.LblVersion = New System.Windows.Forms.Label()
@@ -60,14 +60,14 @@ Partial Class FrmAdmin
         Me.LinkProductKey.TabStop = True
         Me.LinkProductKey.Text = "Clé de produit"
         '
-        'LblDBLoacation
+        'LblDBLocation
         '
-        Me.LblDBLoacation.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LblDBLoacation.Location = New System.Drawing.Point(13, 88)
-        Me.LblDBLoacation.Name = "LblDBLoacation"
-        Me.LblDBLoacation.Size = New System.Drawing.Size(618, 46)
-        Me.LblDBLoacation.TabIndex = 9
-        Me.LblDBLoacation.Text = "Emplacement de la base de données"
+        Me.LblDBLocation.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblDBLocation.Location = New System.Drawing.Point(13, 88)
+        Me.LblDBLocation.Name = "LblDBLocation"
+        Me.LblDBLocation.Size = New System.Drawing.Size(618, 46)
+        Me.LblDBLocation.TabIndex = 9
+        Me.LblDBLocation.Text = "Emplacement de la base de données"
         '
         'LinkDatabase
         '
@@ -309,7 +309,7 @@ Partial Class FrmAdmin
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.LblVersion)
         Me.Controls.Add(Me.LinkDatabase)
-        Me.Controls.Add(Me.LblDBLoacation)
+        Me.Controls.Add(Me.LblDBLocation)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.LinkProductKey)
         Me.Controls.Add(Me.TxtTitle)
@@ -330,7 +330,7 @@ Partial Class FrmAdmin
     End Sub
     Friend WithEvents LinkProductKey As System.Windows.Forms.LinkLabel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents LblDBLoacation As System.Windows.Forms.Label
+    Friend WithEvents LblDBLocation As System.Windows.Forms.Label
     Friend WithEvents LinkDatabase As System.Windows.Forms.LinkLabel
     Friend WithEvents TxtTitle As System.Windows.Forms.Label
     Friend WithEvents LblVersion As System.Windows.Forms.Label

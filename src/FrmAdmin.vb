@@ -21,9 +21,9 @@ Public Class FrmAdmin
             LblVersion.ForeColor = Color.Green
         End If
         If My.Settings.str_db_path = Nothing Then
-            LblDBLoacation.Text = Application.StartupPath
+            LblDBLocation.Text = Application.StartupPath
         Else
-            LblDBLoacation.Text = My.Settings.str_db_path
+            LblDBLocation.Text = My.Settings.str_db_path
         End If
         ' The designer limits this to 0 to 10. Assigning it here raises ValueChanged, which saves
         ' the setting again.
@@ -186,9 +186,9 @@ Public Class FrmAdmin
             MessageBox.Show(ex.Message, "Base de données", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         If My.Settings.str_db_path = Nothing Then
-            LblDBLoacation.Text = Application.StartupPath
+            LblDBLocation.Text = Application.StartupPath
         Else
-            LblDBLoacation.Text = My.Settings.str_db_path
+            LblDBLocation.Text = My.Settings.str_db_path
         End If
 
     End Sub
@@ -201,9 +201,9 @@ Public Class FrmAdmin
             My.Settings.str_db_path = Nothing
             My.Settings.Save()
             If My.Settings.str_db_path = Nothing Then
-                LblDBLoacation.Text = Application.StartupPath
+                LblDBLocation.Text = Application.StartupPath
             Else
-                LblDBLoacation.Text = My.Settings.str_db_path
+                LblDBLocation.Text = My.Settings.str_db_path
             End If
         Else
             Exit Sub
@@ -218,7 +218,7 @@ Public Class FrmAdmin
                 My.Computer.FileSystem.WriteAllBytes(AppDomain.CurrentDomain.BaseDirectory & "PrintCheck.mdb", My.Resources.PrintCheck, False)
                 My.Settings.str_db_path = Nothing
                 My.Settings.Save()
-                LblDBLoacation.Text = Application.StartupPath
+                LblDBLocation.Text = Application.StartupPath
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Base de données", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

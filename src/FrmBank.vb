@@ -298,7 +298,7 @@ Public Class FrmBank
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         ' Each tick (35 ms) repaints EtiPendu so the rotated gradient redraws the title.
         EtiPendu.Refresh()
-        a = a + 1
+        GradientAngle = GradientAngle + 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
@@ -309,7 +309,7 @@ Public Class FrmBank
 
         Dim degrad As New LinearGradientBrush(desRectangle, Color.White, Color.Red, LinearGradientMode.Vertical)
 
-        degrad.RotateTransform(a)
+        degrad.RotateTransform(GradientAngle)
 
         Dim police As New Font("Calibri", 38, FontStyle.Bold)
         e.Graphics.DrawString("Banques", police, degrad, 0, 0)

@@ -32,7 +32,7 @@ Public Class FrmChangePass
                 .Parameters.Clear()
             End With
             MessageBox.Show("Mot de passe modifié avec succès", "Gestion d'utilisateurs", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            FrmUsers.TblUserTableAdapter.Fill(FrmUsers.LocationDataSet.TblUser)
+            FrmUsers.TblUserTableAdapter.Fill(FrmUsers.PrintCheckDataSet.TblUser)
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)

@@ -54,19 +54,19 @@ Public Class FrmCheck
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Runs every 35 ms. Each tick repaints the title and advances ClassCon.a, the gradient's
-    ''' rotation angle in degrees.
+    ''' Runs every 35 ms. Each tick repaints the title and advances ClassCon.GradientAngle, the
+    ''' gradient's rotation angle in degrees.
     ''' </summary>
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        ClassCon.a += 1
+        ClassCon.GradientAngle += 1
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim Mpend As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Dim Pinceau As New System.Drawing.Drawing2D.LinearGradientBrush(Mpend, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical)
-        ' The brush gradient rotates by ClassCon.a, so the title's colors turn a little on every
-        ' repaint.
-        Pinceau.RotateTransform(ClassCon.a)
+        ' The brush gradient rotates by ClassCon.GradientAngle, so the title's colors turn a little
+        ' on every repaint.
+        Pinceau.RotateTransform(ClassCon.GradientAngle)
         Dim police As New Font("Calibri", 38.0!, FontStyle.Bold)
         e.Graphics.DrawString("Chèques", police, Pinceau, 0.0!, 0.0!)
         police.Dispose()

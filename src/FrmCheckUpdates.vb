@@ -5,8 +5,8 @@ Imports System.ComponentModel
 Imports System.Net
 Public Class FrmCheckUpdates
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Dim bw1 As New BackgroundWorker
-        BackgroundProcessLogicMethod(bw1)
+        Dim worker As New BackgroundWorker
+        BackgroundProcessLogicMethod(worker)
         Try
             ' The If body is empty, so only an exception from the check stops the work; a False
             ' result goes on to the download.
@@ -20,10 +20,10 @@ Public Class FrmCheckUpdates
             Exit Sub
         End Try
 
-        Dim do1 As WebClient
+        Dim client As WebClient
         Try
-            do1 = New WebClient
-            do1.DownloadFile(My.Settings.str_link_check, My.Settings.str_startup_path + "\" + "Check_Updates_PrintCheck.LOG")
+            client = New WebClient
+            client.DownloadFile(My.Settings.str_link_check, My.Settings.str_startup_path + "\" + "Check_Updates_PrintCheck.LOG")
         Catch ex As Exception
             ' A remote name resolution failure writes no file, so the completed handler falls
             ' through to the no-connection message.
@@ -36,7 +36,7 @@ Public Class FrmCheckUpdates
                 Exit Sub
             End If
         Finally
-            If do1 IsNot Nothing Then do1.Dispose()
+            If client IsNot Nothing Then client.Dispose()
         End Try
     End Sub
     Public Function BackgroundProcessLogicMethod(ByVal bw As System.ComponentModel.BackgroundWorker) As Short

@@ -13,7 +13,7 @@ Public Class FrmCompany
 
     End Sub
 
-    Private Sub FrmAgency_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Load_Data()
         ' Clearing a non-empty search box raises TextChanged, which reloads once more.
@@ -391,14 +391,14 @@ Public Class FrmCompany
     ''' </summary>
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        ClassCon.a += 1
+        ClassCon.GradientAngle += 1
     End Sub
 
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim r1 As New Rectangle(0, 0, Me.EtiPendu.Width, Me.EtiPendu.Height)
         Dim degrade As New LinearGradientBrush(r1, Color.White, Color.Red, LinearGradientMode.Vertical)
-        degrade.RotateTransform(ClassCon.a)
+        degrade.RotateTransform(ClassCon.GradientAngle)
         Dim police As New Font("Calibri", 38, FontStyle.Bold)
         e.Graphics.DrawString("Société", police, degrade, 0, 0)
         police.Dispose()

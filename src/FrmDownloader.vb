@@ -32,7 +32,7 @@ Public Class FrmDownloader
         End If
     End Sub
 
-    Private Sub btnPauze_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPause.Click
+    Private Sub btnPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPause.Click
         Me.downloader.Pause()
     End Sub
 

@@ -66,7 +66,7 @@ Public Class FrmSaveBank
     Private Sub CmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCancel.Click
         Me.Close()
     End Sub
-    Private Sub FrmSaveType_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FrmSaveBank_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Resets the error marker and icon on closing.
         ErrorProvider1.Clear()
         PicMandatoryField2.Show()
@@ -79,7 +79,7 @@ Public Class FrmSaveBank
         End If
     End Sub
 
-    Private Sub FrmSaveType_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FrmSaveBank_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         TxtLibelle.Focus()
     End Sub
     Private Sub TxtLibelle_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtLibelle.KeyPress
@@ -91,7 +91,7 @@ Public Class FrmSaveBank
     ''' <summary>
     ''' KeyPreview is on, so Escape closes the form whichever control has focus.
     ''' </summary>
-    Private Sub FrmSaveType_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub FrmSaveBank_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
@@ -133,7 +133,7 @@ Public Class FrmSaveBank
     ''' These eight position boxes accept a minus sign; the date pair and the count have their own
     ''' handlers that allow digits only.
     ''' </summary>
-    Private Sub TxtMntY_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSharpY.KeyPress, TxtSharpX.KeyPress, TxtOrderY.KeyPress, TxtOrderX.KeyPress, TxtMntY.KeyPress, TxtMntX.KeyPress, TxtLetterY.KeyPress, TxtLetterX.KeyPress
+    Private Sub TxtPosition_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSharpY.KeyPress, TxtSharpX.KeyPress, TxtOrderY.KeyPress, TxtOrderX.KeyPress, TxtMntY.KeyPress, TxtMntX.KeyPress, TxtLetterY.KeyPress, TxtLetterX.KeyPress
         Dim KeyAscii As Short
         ' Ctrl-A arrives as character 1; after SelectAll it is also rejected by the filter below,
         ' so it never reaches the text.

@@ -10,7 +10,7 @@ Public Class FrmUsers
     End Sub
     Private Sub Load_Data()
         TblUserBindingSource.Filter = Nothing
-        TblUserTableAdapter.Fill(LocationDataSet.TblUser)
+        TblUserTableAdapter.Fill(PrintCheckDataSet.TblUser)
     End Sub
     Public Sub Action_Save()
         Try
@@ -236,12 +236,12 @@ Public Class FrmUsers
     End Sub
     Private Sub AnimationPendu(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        a = a + 1
+        GradientAngle = GradientAngle + 1
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim Rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Dim linearbrush As New System.Drawing.Drawing2D.LinearGradientBrush(Rect, Color.White, Color.Red, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
-        linearbrush.RotateTransform(a)
+        linearbrush.RotateTransform(GradientAngle)
         Dim police As New Font("Calibri", 38, FontStyle.Bold)
         e.Graphics.DrawString("Utilisateurs", police, linearbrush, 0, 0)
         police.Dispose()

@@ -18,59 +18,59 @@ Namespace My
 
             Try
                 If System.IO.File.Exists(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log") Then
-                    Dim path_exist As String() = Nothing
+                    Dim fields As String() = Nothing
 
                     Using sr As New System.IO.StreamReader(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
                         Dim line As String = sr.ReadToEnd()
                         ' Values are split on "|", so no stored value can contain that character.
-                        path_exist = line.Split(New Char() {"|"c})
+                        fields = line.Split(New Char() {"|"c})
                         sr.Close()
                     End Using
                     ' Fields are read by fixed position, 0 to 20, and each is saved at once, so a
                     ' file with fewer fields keeps the values already read and skips the rest.
-                    My.Settings.printer_default = path_exist(0).ToString
+                    My.Settings.printer_default = fields(0).ToString
                     My.Settings.Save()
-                    My.Settings.str_db_path = path_exist(1).ToString
+                    My.Settings.str_db_path = fields(1).ToString
                     My.Settings.Save()
-                    My.Settings.order_check = path_exist(2).ToString
+                    My.Settings.order_check = fields(2).ToString
                     My.Settings.Save()
-                    My.Settings.order_activ = path_exist(3).ToString
+                    My.Settings.order_activ = fields(3).ToString
                     My.Settings.Save()
-                    My.Settings.check_message = path_exist(4).ToString
+                    My.Settings.check_message = fields(4).ToString
                     My.Settings.Save()
-                    My.Settings.logo_sizemode = path_exist(5).ToString
+                    My.Settings.logo_sizemode = fields(5).ToString
                     My.Settings.Save()
-                    My.Settings.product_key = path_exist(6).ToString
+                    My.Settings.product_key = fields(6).ToString
                     My.Settings.Save()
-                    My.Settings.edit_db_location = path_exist(7).ToString
+                    My.Settings.edit_db_location = fields(7).ToString
                     My.Settings.Save()
                     ' A non-numeric value here, or at fields 12 and 18, throws and skips every
                     ' later field.
-                    My.Settings.splashscreen_timeout = CInt(path_exist(8).ToString)
+                    My.Settings.splashscreen_timeout = CInt(fields(8).ToString)
                     My.Settings.Save()
-                    My.Settings.mnt_ltr = path_exist(9).ToString
+                    My.Settings.mnt_ltr = fields(9).ToString
                     My.Settings.Save()
-                    My.Settings.default_bank = path_exist(10).ToString
+                    My.Settings.default_bank = fields(10).ToString
                     My.Settings.Save()
-                    My.Settings.banks_list = path_exist(11).ToString
+                    My.Settings.banks_list = fields(11).ToString
                     My.Settings.Save()
-                    My.Settings.str_security = CInt(path_exist(12).ToString)
+                    My.Settings.str_security = CInt(fields(12).ToString)
                     My.Settings.Save()
-                    My.Settings.str_init_sec = path_exist(13).ToString
+                    My.Settings.str_init_sec = fields(13).ToString
                     My.Settings.Save()
-                    My.Settings.default_company = path_exist(14).ToString
+                    My.Settings.default_company = fields(14).ToString
                     My.Settings.Save()
-                    My.Settings.auto_update = path_exist(15).ToString
+                    My.Settings.auto_update = fields(15).ToString
                     My.Settings.Save()
-                    My.Settings.str_startup_path = path_exist(16).ToString
+                    My.Settings.str_startup_path = fields(16).ToString
                     My.Settings.Save()
-                    My.Settings.str_place = path_exist(17).ToString
+                    My.Settings.str_place = fields(17).ToString
                     My.Settings.Save()
-                    My.Settings.bl_activ_date = CBool(path_exist(18).ToString)
+                    My.Settings.bl_activ_date = CBool(fields(18).ToString)
                     My.Settings.Save()
-                    My.Settings.str_link_check = path_exist(19).ToString
+                    My.Settings.str_link_check = fields(19).ToString
                     My.Settings.Save()
-                    My.Settings.str_link_update = path_exist(20).ToString
+                    My.Settings.str_link_update = fields(20).ToString
                     My.Settings.Save()
                 End If
             Catch ex As Exception
