@@ -6,7 +6,7 @@ Public Class FrmActivation
             ' SauveParam.log is restored at each start, so it takes the accepted key.
             Call ClassCon.Sauve_Param_Global()
             Dim strlog As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-            strlog.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            strlog.Write(ClassCon.strSauveParam & Environment.NewLine)
             strlog.Close()
             Me.Close()
         End If

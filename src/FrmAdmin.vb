@@ -120,7 +120,7 @@ Public Class FrmAdmin
                 My.Settings.Save()
                 Call ClassCon.Sauve_Param_Global()
                 Dim myFile As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-                myFile.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+                myFile.Write(ClassCon.strSauveParam & Environment.NewLine)
                 myFile.Close()
                 MsgBox("Pour changer l'emplacement de la base données il faut redémarrer l'application", MsgBoxStyle.Information, "Base de données")
                 ' Starts a new instance before this one ends, so the restart needs no user action.
@@ -232,7 +232,7 @@ Public Class FrmAdmin
             Call ClassCon.Sauve_Param_Global()
             ' Opened without append, so each save replaces the previous log.
             Dim myFile As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-            myFile.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            myFile.Write(ClassCon.strSauveParam & Environment.NewLine)
             myFile.Close()
             MsgBox("Paramètres sauvegardée avec succès", MsgBoxStyle.Information, My.Application.Info.Title)
         Catch ex As Exception

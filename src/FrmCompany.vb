@@ -484,7 +484,7 @@ Public Class FrmCompany
                 ' The raw file bytes are stored rather than the Bitmap, so the file's original
                 ' format is kept. Rows(0) fails if the company is no longer present, and that
                 ' error is caught below.
-                oRow("Logo") = imgbin.ToArray
+                oRow("Logo") = imgbin
 
                 'Thread Process
                 Application.DoEvents()

@@ -26,7 +26,7 @@ Public Class FrmConnection
             ElseIf hash = "AAD1B4DB34D3CCB1C0DE0BA1541E2A03D37B26DD7AB816994A0D2CED1A5DB99C" Then
                 My.Settings.str_security += 1
 
-                My.Settings().str_init_sec = Nothing
+                My.Settings.str_init_sec = Nothing
                 ' The counter and cleared flag are saved first, so they persist even if the
                 ' parameter save or log write below fails.
                 My.Settings.Save()
@@ -35,7 +35,7 @@ Public Class FrmConnection
                     ' This StreamWriter constructor overwrites the file, so the log holds only the
                     ' latest save.
                     Dim strlog As New StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-                    strlog.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+                    strlog.Write(ClassCon.strSauveParam & Environment.NewLine)
                     strlog.Close()
 
                 Catch ex As Exception

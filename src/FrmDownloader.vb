@@ -92,7 +92,7 @@ Public Class FrmDownloader
         Try
             ClassCon.Sauve_Param_Global()
             Dim strFicherSauveParam As New System.IO.StreamWriter(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-            strFicherSauveParam.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            strFicherSauveParam.Write(ClassCon.strSauveParam & Environment.NewLine)
             strFicherSauveParam.Close()
         Catch ex As Exception
             ' Installing now would lose the settings that could not be saved.

@@ -8,10 +8,10 @@ Public Class FrmMessage
         If CheckBox1.Checked Then
             ' The choice is saved on each toggle, so it holds even when the window is closed
             ' without OK.
-            My.Settings().check_message = "check_message"
+            My.Settings.check_message = "check_message"
             My.Settings.Save()
         Else
-            My.Settings().check_message = Nothing
+            My.Settings.check_message = Nothing
             My.Settings.Save()
         End If
     End Sub

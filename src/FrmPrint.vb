@@ -11,7 +11,7 @@ Public Class FrmPrint
             ClassCon.Sauve_Param_Global()
             ' This StreamWriter overwrites SauveParam.log, so only the last save is kept.
             Dim objwritter As New StreamWriter(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-            objwritter.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            objwritter.Write(ClassCon.strSauveParam & Environment.NewLine)
             objwritter.Close()
 
         Catch ex As Exception

@@ -201,7 +201,6 @@ Partial Public Class FrmPrintCheck
         Dim ltr2xy() As String = Nothing
         Dim ordxy() As String = Nothing
         Dim datexy() As String = Nothing
-        Dim ord2xy() As String = Nothing
         With ClassCon.mycommand
             .Connection = ClassCon.sqlcon
             .CommandText = "select mntxy,ltr1xy,ltr2xy,ordxy,datexy,ltr1nbr from TblBanc where idbanc=?"
@@ -211,11 +210,11 @@ Partial Public Class FrmPrintCheck
         ClassCon.SQLread = ClassCon.mycommand.ExecuteReader
         Do While ClassCon.SQLread.Read()
 
-            ltrxy = ClassCon.SQLread(0).ToString.Split(CChar("/"))
-            ltr1xy = ClassCon.SQLread(1).ToString.Split(CChar("/"))
-            ltr2xy = ClassCon.SQLread(2).ToString.Split(CChar("/"))
-            ordxy = ClassCon.SQLread(3).ToString.Split(CChar("/"))
-            datexy = ClassCon.SQLread(4).ToString.Split(CChar("/"))
+            ltrxy = ClassCon.SQLread(0).ToString.Split("/"c)
+            ltr1xy = ClassCon.SQLread(1).ToString.Split("/"c)
+            ltr2xy = ClassCon.SQLread(2).ToString.Split("/"c)
+            ordxy = ClassCon.SQLread(3).ToString.Split("/"c)
+            datexy = ClassCon.SQLread(4).ToString.Split("/"c)
             SP_NBR_WORD = ClassCon.SQLread(5).ToString - 1
         Loop
         ClassCon.SQLread.Close()
@@ -236,7 +235,7 @@ Partial Public Class FrmPrintCheck
         line = New Pen(Color.Transparent)
         e.Graphics.DrawRectangle(line, CInt(ltrxy(0)), CInt(ltrxy(1)), 650, 20)
         sf.Alignment = StringAlignment.Far
-        Mnt = CDec(Replace(TxtMontant.Text.ToString, ".", Sep))
+        Mnt = CDec(Replace(TxtMontant.Text, ".", Sep))
         Mnt = Math.Round(Mnt, 3)
         Mnt = Mnt.ToString("f3")
         If Mnt.ToString.Length > 7 Then
@@ -247,7 +246,7 @@ Partial Public Class FrmPrintCheck
 
 
         Dim mnt_text As String = TxtMontantLetter.Text
-        Dim words() As String = mnt_text.Split(CChar(" "))
+        Dim words() As String = mnt_text.Split(" "c)
         Dim word As String
         Dim ltr1 As String = Nothing
         Dim ltr2 As String = Nothing
@@ -489,7 +488,7 @@ Partial Public Class FrmPrintCheck
             End If
             Envoyer()
             Dim Mnt As Decimal
-            Mnt = CDec(Replace(TxtMontant.Text.ToString, ".", Sep))
+            Mnt = CDec(Replace(TxtMontant.Text, ".", Sep))
             Mnt = Math.Round(Mnt, 3)
             Mnt = Mnt.ToString("f3")
 
@@ -502,7 +501,7 @@ Partial Public Class FrmPrintCheck
             End If
 
             Dim mnt_text As String = TxtMontantLetter.Text
-            Dim words() As String = mnt_text.Split(CChar(" "))
+            Dim words() As String = mnt_text.Split(" "c)
             Dim word As String
             Dim ltr1 As String = Nothing
             Dim ltr2 As String = Nothing
@@ -531,8 +530,7 @@ Partial Public Class FrmPrintCheck
         ' Pour que CTRL+A fonctionne
         If e.KeyChar = Convert.ToChar(1) Then
             ' Permet de dire quel objet vient d'appuer sur CTRL+A
-            Dim o As TextBox = (CType(sender, TextBox))
-            o.SelectAll()
+            CType(sender, TextBox).SelectAll()
             ' Aucune autre action, par exemple copier-coller
             e.Handled = True
         End If
@@ -541,7 +539,7 @@ Partial Public Class FrmPrintCheck
         Dim keyAscii As Short = CShort(Asc(e.KeyChar))
         ' Si le charactère n'est pas ascii comprise entre 0 et 9 ni point ni retout arrière
         ' ou bien que son index est 0 alors il n'est pas traité
-        If InStr("0123456789." & ControlChars.Back, CStr(Chr(keyAscii))) = 0 Then
+        If InStr("0123456789." & ControlChars.Back, Chr(keyAscii)) = 0 Then
             e.Handled = True
         End If
 
@@ -552,8 +550,7 @@ Partial Public Class FrmPrintCheck
         ' Pour que CTRL+A fonctionne
         If e.KeyChar = Convert.ToChar(1) Then
             ' Permet de dire quel objet vient d'appuer sur CTRL+A
-            Dim o As TextBox = (CType(sender, TextBox))
-            o.SelectAll()
+            CType(sender, TextBox).SelectAll()
             ' Aucune autre action, par exemple copier-coller
             e.Handled = True
         End If
@@ -594,11 +591,11 @@ Partial Public Class FrmPrintCheck
             Dim strText() As String = TxtMontant.Text.Split(".")
 
             If Not (strText(1) = Nothing OrElse Val(strText(1)) = "0") Then
-                Select Case strText(1).PadRight(3, CChar("0"))
+                Select Case strText(1).PadRight(3, "0"c)
                     Case "001"
-                        StrDec = " " & strText(1).PadRight(3, CChar("0")).Substring(0, 3) & " MILLIME"
+                        StrDec = " " & strText(1).PadRight(3, "0"c).Substring(0, 3) & " MILLIME"
                     Case Else
-                        StrDec = " " & strText(1).PadRight(3, CChar("0")).Substring(0, 3) & " MILLIMES"
+                        StrDec = " " & strText(1).PadRight(3, "0"c).Substring(0, 3) & " MILLIMES"
                 End Select
             End If
         End If

@@ -18,7 +18,7 @@ Public Class LoginForm
             ' SauveParam.log is restored at each start, so it takes the new path and cleared flag.
             Call ClassCon.Sauve_Param_Global()
             Dim strlog As New System.IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
-            strlog.Write(ClassCon.strSauveParam.ToString & Environment.NewLine)
+            strlog.Write(ClassCon.strSauveParam & Environment.NewLine)
             strlog.Close()
         End If
 

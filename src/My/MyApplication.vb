@@ -28,49 +28,49 @@ Namespace My
                     End Using
                     ' Fields are read by fixed position, 0 to 20, and each is saved at once, so a
                     ' file with fewer fields keeps the values already read and skips the rest.
-                    My.Settings.printer_default = fields(0).ToString
+                    My.Settings.printer_default = fields(0)
                     My.Settings.Save()
-                    My.Settings.str_db_path = fields(1).ToString
+                    My.Settings.str_db_path = fields(1)
                     My.Settings.Save()
-                    My.Settings.order_check = fields(2).ToString
+                    My.Settings.order_check = fields(2)
                     My.Settings.Save()
-                    My.Settings.order_activ = fields(3).ToString
+                    My.Settings.order_activ = fields(3)
                     My.Settings.Save()
-                    My.Settings.check_message = fields(4).ToString
+                    My.Settings.check_message = fields(4)
                     My.Settings.Save()
-                    My.Settings.logo_sizemode = fields(5).ToString
+                    My.Settings.logo_sizemode = fields(5)
                     My.Settings.Save()
-                    My.Settings.product_key = fields(6).ToString
+                    My.Settings.product_key = fields(6)
                     My.Settings.Save()
-                    My.Settings.edit_db_location = fields(7).ToString
+                    My.Settings.edit_db_location = fields(7)
                     My.Settings.Save()
                     ' A non-numeric value here, or at fields 12 and 18, throws and skips every
                     ' later field.
-                    My.Settings.splashscreen_timeout = CInt(fields(8).ToString)
+                    My.Settings.splashscreen_timeout = CInt(fields(8))
                     My.Settings.Save()
-                    My.Settings.mnt_ltr = fields(9).ToString
+                    My.Settings.mnt_ltr = fields(9)
                     My.Settings.Save()
-                    My.Settings.default_bank = fields(10).ToString
+                    My.Settings.default_bank = fields(10)
                     My.Settings.Save()
-                    My.Settings.banks_list = fields(11).ToString
+                    My.Settings.banks_list = fields(11)
                     My.Settings.Save()
-                    My.Settings.str_security = CInt(fields(12).ToString)
+                    My.Settings.str_security = CInt(fields(12))
                     My.Settings.Save()
-                    My.Settings.str_init_sec = fields(13).ToString
+                    My.Settings.str_init_sec = fields(13)
                     My.Settings.Save()
-                    My.Settings.default_company = fields(14).ToString
+                    My.Settings.default_company = fields(14)
                     My.Settings.Save()
-                    My.Settings.auto_update = fields(15).ToString
+                    My.Settings.auto_update = fields(15)
                     My.Settings.Save()
-                    My.Settings.str_startup_path = fields(16).ToString
+                    My.Settings.str_startup_path = fields(16)
                     My.Settings.Save()
-                    My.Settings.str_place = fields(17).ToString
+                    My.Settings.str_place = fields(17)
                     My.Settings.Save()
-                    My.Settings.bl_activ_date = CBool(fields(18).ToString)
+                    My.Settings.bl_activ_date = CBool(fields(18))
                     My.Settings.Save()
-                    My.Settings.str_link_check = fields(19).ToString
+                    My.Settings.str_link_check = fields(19)
                     My.Settings.Save()
-                    My.Settings.str_link_update = fields(20).ToString
+                    My.Settings.str_link_update = fields(20)
                     My.Settings.Save()
                 End If
             Catch ex As Exception
@@ -79,7 +79,7 @@ Namespace My
 
             ' This runs after the restore, so a restored path with neither ":" nor "\" is replaced
             ' by the default.
-            If My.Settings.str_startup_path.ToString.Contains(":") Or My.Settings.str_startup_path.ToString.Contains("\") Then
+            If My.Settings.str_startup_path.Contains(":") Or My.Settings.str_startup_path.Contains("\") Then
 
             Else
                 My.Settings.str_startup_path = "C:\PRINTCHECK"
