@@ -184,7 +184,7 @@ Partial Public Class FrmPrintCheck
         Envoyer()
     End Sub
 
-#Region "Pirnt check"
+#Region "Print check"
     Private Sub PrintCheck_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintCheck.PrintPage
         Dim line As Pen
         Dim SP_NBR_WORD As Integer
